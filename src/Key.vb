@@ -146,6 +146,7 @@ Public Class Key
             Timer1.Stop()
             ' Timer2 is stopped too so a pending pause cannot call Toi on a closing form.
             Timer2.Stop()
+            Call LogWrite()
             Me.Close()
         ElseIf PassTime2 > LimitTime Then
             'タイムアップ

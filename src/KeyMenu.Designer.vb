@@ -22,6 +22,7 @@ Partial Class KeyMenu
         Me.components = New System.ComponentModel.Container
         Me.btnTime = New System.Windows.Forms.Button
         Me.btnTime2 = New System.Windows.Forms.Button
+        Me.btnKey = New System.Windows.Forms.Button
         Me.Label12 = New System.Windows.Forms.Label
         Me.btnReturn = New System.Windows.Forms.Button
         Me.Label1 = New System.Windows.Forms.Label
@@ -64,7 +65,7 @@ Partial Class KeyMenu
         Me.btnTime.BackColor = System.Drawing.Color.White
         Me.btnTime.Font = New System.Drawing.Font("MS UI Gothic", 14.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.btnTime.ForeColor = System.Drawing.Color.DodgerBlue
-        Me.btnTime.Location = New System.Drawing.Point(84, 111)
+        Me.btnTime.Location = New System.Drawing.Point(84, 130)
         Me.btnTime.Name = "btnTime"
         Me.btnTime.Size = New System.Drawing.Size(295, 31)
         Me.btnTime.TabIndex = 0
@@ -76,12 +77,24 @@ Partial Class KeyMenu
         Me.btnTime2.BackColor = System.Drawing.Color.White
         Me.btnTime2.Font = New System.Drawing.Font("MS UI Gothic", 14.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.btnTime2.ForeColor = System.Drawing.Color.DodgerBlue
-        Me.btnTime2.Location = New System.Drawing.Point(84, 148)
+        Me.btnTime2.Location = New System.Drawing.Point(84, 167)
         Me.btnTime2.Name = "btnTime2"
         Me.btnTime2.Size = New System.Drawing.Size(295, 31)
         Me.btnTime2.TabIndex = 1
         Me.btnTime2.Text = "かなのローマ字入力練習"
         Me.btnTime2.UseVisualStyleBackColor = False
+        '
+        'btnKey
+        '
+        Me.btnKey.BackColor = System.Drawing.Color.White
+        Me.btnKey.Font = New System.Drawing.Font("MS UI Gothic", 14.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.btnKey.ForeColor = System.Drawing.Color.DodgerBlue
+        Me.btnKey.Location = New System.Drawing.Point(84, 93)
+        Me.btnKey.Name = "btnKey"
+        Me.btnKey.Size = New System.Drawing.Size(295, 31)
+        Me.btnKey.TabIndex = 2
+        Me.btnKey.Text = "キーボードゲーム"
+        Me.btnKey.UseVisualStyleBackColor = False
         '
         'Label12
         '
@@ -110,7 +123,7 @@ Partial Class KeyMenu
         '
         Me.Label1.AutoSize = True
         Me.Label1.ForeColor = System.Drawing.Color.White
-        Me.Label1.Location = New System.Drawing.Point(252, 182)
+        Me.Label1.Location = New System.Drawing.Point(252, 199)
         Me.Label1.Name = "Label1"
         Me.Label1.Size = New System.Drawing.Size(127, 12)
         Me.Label1.TabIndex = 79
@@ -517,6 +530,7 @@ Partial Class KeyMenu
         Me.Controls.Add(Me.btnReturn)
         Me.Controls.Add(Me.Label12)
         Me.Controls.Add(Me.btnTime2)
+        Me.Controls.Add(Me.btnKey)
         Me.Controls.Add(Me.btnTime)
         Me.Controls.Add(Me.GroupBox1)
         Me.MaximizeBox = False
@@ -530,6 +544,7 @@ Partial Class KeyMenu
     End Sub
     Friend WithEvents btnTime As System.Windows.Forms.Button
     Friend WithEvents btnTime2 As System.Windows.Forms.Button
+    Friend WithEvents btnKey As System.Windows.Forms.Button
     Friend WithEvents Label12 As System.Windows.Forms.Label
     Friend WithEvents btnReturn As System.Windows.Forms.Button
     Friend WithEvents Label1 As System.Windows.Forms.Label

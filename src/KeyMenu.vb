@@ -51,6 +51,17 @@ Public Class KeyMenu
         Timer1.Start() 'タイマーイベントの再起動
     End Sub
 
+    Private Sub btnKey_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnKey.Click
+
+        '  item  : タイマーイベントの一時停止
+        '          キーボードゲームの画面起動
+
+        Timer1.Stop() 'タイマーイベントの一時差し止め
+        Dim frm As New Key  'インスタンスの作成
+        frm.ShowDialog()      'フォームの起動
+        Timer1.Start() 'タイマーイベントの再起動
+    End Sub
+
     Private Sub btnTimeManu_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnTimeManu.Click
 
         '  item  : タイマーイベントの一時停止
