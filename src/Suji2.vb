@@ -65,11 +65,6 @@ Public Class Suji2
 
         Dim rnd As New System.Random
 
-        ' Drawing a question itself counts as one tick, so each question starts with PassTime at
-        ' 1.
-        PassTime = PassTime + 1
-        PassTimeAll = PassTimeAll + 1
-
         解答欄.Text = ""
 
         問題欄.Text = ""
