@@ -26,6 +26,8 @@ Public Class Log
                 Dim line As String
                 Dim lines() As String
 
+                ' The grid is unbound while the rows go in and bound again before the sort.
+                Me.LogTableDgv.DataSource = Nothing
                 While sr.Peek() >= 0
 
                     line = sr.ReadLine()
@@ -45,6 +47,7 @@ Public Class Log
                                                        lines(7).ToString)
 
                 End While
+                Me.LogTableDgv.DataSource = LogTableBindingSource
 
                 ' Sorts as text on the hidden SortKey column (index 7). The delete save writes
                 ' rows back in grid order, and the best grouping walks the grid in that order.
@@ -76,6 +79,7 @@ Public Class Log
         cnt = LogTableDgv.RowCount
 
         Me.LogData.LogTableSel.Clear()
+        Me.LogTableSelDgv.DataSource = Nothing
         ' Empty filter text matches every row, since Contains("") is True. Matching is
         ' case-sensitive and walks the grid in its current display order. Each search replaces the
         ' previous result.
@@ -91,6 +95,7 @@ Public Class Log
                    LogTableDgv.Rows(i).Cells(7).Value.ToString)
             End If
         Next
+        Me.LogTableSelDgv.DataSource = LogTableSelBindingSource
     End Sub
 
     Private Sub btnSelKubn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSelKubn.Click
@@ -100,6 +105,7 @@ Public Class Log
         cnt = LogTableDgv.RowCount
 
         Me.LogData.LogTableSel.Clear()
+        Me.LogTableSelDgv.DataSource = Nothing
         ' Same rules as the name search, applied to 区分１.
         For i = 0 To cnt - 2
             If LogTableDgv.Rows(i).Cells(1).Value.ToString.Contains(抽出文言.Text) = True Then
@@ -113,6 +119,7 @@ Public Class Log
                    LogTableDgv.Rows(i).Cells(7).Value.ToString)
             End If
         Next
+        Me.LogTableSelDgv.DataSource = LogTableSelBindingSource
     End Sub
 
     Private Sub btnSelDate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSelDate.Click
@@ -122,6 +129,7 @@ Public Class Log
         cnt = LogTableDgv.RowCount
 
         Me.LogData.LogTableSel.Clear()
+        Me.LogTableSelDgv.DataSource = Nothing
         ' Same rules as the name search, applied to the 日付 text as shown.
         For i = 0 To cnt - 2
             If LogTableDgv.Rows(i).Cells(3).Value.ToString.Contains(抽出文言.Text) = True Then
@@ -135,6 +143,7 @@ Public Class Log
                    LogTableDgv.Rows(i).Cells(7).Value.ToString)
             End If
         Next
+        Me.LogTableSelDgv.DataSource = LogTableSelBindingSource
     End Sub
 
     Private Sub btnBest_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBest.Click
@@ -328,10 +337,13 @@ Public Class Log
                 '１件削除する
                 '-------------------------------
                 Dim delrow As Integer = LogTableDgv.CurrentRow().Index
-                ' Removing the row from the bound grid also deletes it from LogTable. The file is
-                ' then rewritten from the grid in its current sort order, so the file and the
-                ' table stay in step.
-                LogTableDgv.Rows.RemoveAt(delrow)
+                ' Removing the row through the binding source deletes it from LogTable. The file
+                ' is then rewritten from the grid in its current sort order, so the file and the
+                ' table stay in step. The new-row placeholder is off meanwhile, so that the current
+                ' cell does not move onto it when the last row goes.
+                LogTableDgv.AllowUserToAddRows = False
+                LogTableBindingSource.RemoveAt(delrow)
+                LogTableDgv.AllowUserToAddRows = True
                 '-----------------------------
                 'その後ファイル保存
                 '-------------------------------

@@ -23,6 +23,8 @@ Public Class LogBest
                 ' Encoding.Default reads the file in the system's ANSI code page.
                 srlogBest = New System.IO.StreamReader(bestfilePath, System.Text.Encoding.Default)
 
+                ' The grid is unbound while the rows go in and bound again before the sort.
+                LogTableBestDgv.DataSource = Nothing
                 While srlogBest.Peek() >= 0
                     Dim buffbest As String = srlogBest.ReadLine()
                     Dim strDatabest() As String = buffbest.Split(delimitChar)
@@ -33,6 +35,7 @@ Public Class LogBest
                                                                strDatabest(3).ToString, strDatabest(4).ToString, strDatabest(5).ToString, _
                                                                strDatabest(6).ToString, strDatabest(7).ToString)
                 End While
+                LogTableBestDgv.DataSource = LogTableBestBindingSource
                 LogTableBestDgv.Sort(LogTableBestDgv.Columns(0), ListSortDirection.Ascending)
                 srlogBest.Close()
             End If
@@ -62,6 +65,7 @@ Public Class LogBest
 
         ' Clear first so each search replaces the previous results instead of appending.
         Me.LogData.LogTableBestSel.Clear()
+        LogTableBestSelDgv.DataSource = Nothing
 
         ' Stop at RowCount - 2 because the last grid row is the empty new-row placeholder; with 5
         ' records RowCount is 6 and indices 0 to 4 are read.
@@ -80,6 +84,7 @@ Public Class LogBest
 
             End If
         Next
+        LogTableBestSelDgv.DataSource = LogTableBestSelBindingSource
 
     End Sub
 End Class
