@@ -42,6 +42,8 @@ Public Class Record
                 Dim stBuffer As String
                 Dim ArrayData() As String
 
+                ' The grid is unbound while the rows go in and bound again before the sort.
+                RecordDgv.DataSource = Nothing
                 Do While sr.Peek() >= 0
 
                     '1行読み込む
@@ -62,6 +64,7 @@ Public Class Record
 
                     End If
                 Loop
+                RecordDgv.DataSource = RecordTableBindingSource
                 ' Stepping back one row leaves the last past entry visible at the top of the grid.
                 If SIndex > 0 Then
                     SIndex = SIndex - 1
@@ -130,7 +133,11 @@ Public Class Record
         If r = Windows.Forms.DialogResult.OK Then
             ' The date is stored as 年/月/日 exactly as typed. Sorting, shading and the past-date
             ' count all assume a four-digit year followed by zero-padded parts.
+            ' The new-row placeholder is off while the row goes in, so that an empty grid shows
+            ' its first row.
+            RecordDgv.AllowUserToAddRows = False
             Me.RecordDataSet.RecordTable.AddRecordTableRow(RecordPop.年.Text & "/" & RecordPop.月.Text & "/" & RecordPop.日.Text, RecordPop.記録区分.Text, RecordPop.記録内容.Text, RecordPop.備考.Text, RecordPop.身長.Text, RecordPop.体重.Text, RecordPop.標準体重.Text, RecordPop.血圧.Text, RecordPop.添付ファイル.Text)
+            RecordDgv.AllowUserToAddRows = True
             Me.RecordDgv.Sort(RecordDgv.Columns(0), System.ComponentModel.ListSortDirection.Ascending)
         End If
 
@@ -242,7 +249,11 @@ Public Class Record
             If FileSize <> 0 Then
                 ' A delete, unlike an edit, rewrites the file at once.
                 RowIndex = Me.RecordDgv.CurrentRow.Index
-                Me.RecordDgv.Rows.RemoveAt(RowIndex)
+                ' The row goes through the binding source, with the new-row placeholder off so
+                ' that the current cell does not move onto it when the last row goes.
+                RecordDgv.AllowUserToAddRows = False
+                RecordTableBindingSource.RemoveAt(RowIndex)
+                RecordDgv.AllowUserToAddRows = True
                 Call RecordWrite()
             Else
                 MsgBox("レコードが１件もありません。追加ボタンをクリックして下さい。")
@@ -451,6 +462,7 @@ Public Class Record
 
         ' Each search replaces the earlier results instead of adding to them.
         RecordDataSet.RecordTableSel.Clear()
+        RecordDgvSel.DataSource = Nothing
 
         For i = 0 To RowCount - 2
             ' String.Contains is case-sensitive, and an empty search text matches every row.
@@ -458,6 +470,7 @@ Public Class Record
                 Me.RecordDataSet.RecordTableSel.AddRecordTableSelRow(RecordDgv.Rows(i).Cells(0).Value.ToString, RecordDgv.Rows(i).Cells(1).Value.ToString, RecordDgv.Rows(i).Cells(2).Value.ToString, RecordDgv.Rows(i).Cells(3).Value.ToString, RecordDgv.Rows(i).Cells(4).Value.ToString, RecordDgv.Rows(i).Cells(5).Value.ToString, RecordDgv.Rows(i).Cells(6).Value.ToString, RecordDgv.Rows(i).Cells(7).Value.ToString, RecordDgv.Rows(i).Cells(8).Value.ToString)
             End If
         Next
+        RecordDgvSel.DataSource = RecordTableSelBindingSource
         RowCountSel = RecordDgvSel.RowCount
 
         For i = 0 To RowCountSel - 2
@@ -485,12 +498,14 @@ Public Class Record
         RowCount = RecordDgv.RowCount
 
         RecordDataSet.RecordTableSel.Clear()
+        RecordDgvSel.DataSource = Nothing
 
         For i = 0 To RowCount - 2
             If RecordDgv.Rows(i).Cells(2).Value.ToString.Contains(抽出区分.Text) Then
                 Me.RecordDataSet.RecordTableSel.AddRecordTableSelRow(RecordDgv.Rows(i).Cells(0).Value.ToString, RecordDgv.Rows(i).Cells(1).Value.ToString, RecordDgv.Rows(i).Cells(2).Value.ToString, RecordDgv.Rows(i).Cells(3).Value.ToString, RecordDgv.Rows(i).Cells(4).Value.ToString, RecordDgv.Rows(i).Cells(5).Value.ToString, RecordDgv.Rows(i).Cells(6).Value.ToString, RecordDgv.Rows(i).Cells(7).Value.ToString, RecordDgv.Rows(i).Cells(8).Value.ToString)
             End If
         Next
+        RecordDgvSel.DataSource = RecordTableSelBindingSource
         RecordDgvSel.EnableHeadersVisualStyles = False
         RecordDgvSel.ColumnHeadersDefaultCellStyle.BackColor = Color.Plum
         RecordDgvSel.RowHeadersDefaultCellStyle.BackColor = Color.Plum
@@ -504,12 +519,14 @@ Public Class Record
         RowCount = RecordDgv.RowCount
 
         RecordDataSet.RecordTableSel.Clear()
+        RecordDgvSel.DataSource = Nothing
 
         For i = 0 To RowCount - 2
             If RecordDgv.Rows(i).Cells(3).Value.ToString.Contains(抽出区分.Text) Then
                 Me.RecordDataSet.RecordTableSel.AddRecordTableSelRow(RecordDgv.Rows(i).Cells(0).Value.ToString, RecordDgv.Rows(i).Cells(1).Value.ToString, RecordDgv.Rows(i).Cells(2).Value.ToString, RecordDgv.Rows(i).Cells(3).Value.ToString, RecordDgv.Rows(i).Cells(4).Value.ToString, RecordDgv.Rows(i).Cells(5).Value.ToString, RecordDgv.Rows(i).Cells(6).Value.ToString, RecordDgv.Rows(i).Cells(7).Value.ToString, RecordDgv.Rows(i).Cells(8).Value.ToString)
             End If
         Next
+        RecordDgvSel.DataSource = RecordTableSelBindingSource
         RecordDgvSel.EnableHeadersVisualStyles = False
         RecordDgvSel.ColumnHeadersDefaultCellStyle.BackColor = Color.Plum
         RecordDgvSel.RowHeadersDefaultCellStyle.BackColor = Color.Plum

@@ -172,8 +172,8 @@ Public Class RecordUp
             年.Text = "2007"
         End Try
 
-        ' This is a text comparison, which orders four-digit years the same as numbers.
-        If 年.Text < "1900" Then
+        ' The text is converted to a number here, so a short year such as "26" is set to 1900.
+        If 年.Text < 1900 Then
             MsgBox("入力値が不正です。年を1900にします。")
             年.Text = "1900"
         End If
