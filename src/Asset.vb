@@ -33,6 +33,8 @@ Public Class Asset
                 Dim sr As New StreamReader(filename, _
                   System.Text.Encoding.Default)
 
+                ' The grid is unbound while the rows go in and bound again before the sort.
+                AssetTableDgv.DataSource = Nothing
                 ' 読み込みできる文字がなくなるまで繰り返す
                 Do While sr.Peek() >= 0
                     ' ファイルを 1 行ずつ読み込む
@@ -67,6 +69,7 @@ Public Class Asset
                     Row = Row - 1
                 End If
 
+                AssetTableDgv.DataSource = AssetTableBindingSource
                 AssetTableDgv.FirstDisplayedScrollingRowIndex = Row
                 AssetTableDgv.Sort(AssetTableDgv.Columns(0), System.ComponentModel.ListSortDirection.Ascending)
 
@@ -100,7 +103,11 @@ Public Class Asset
 
 
         If returnAssetUp = DialogResult.OK Then
+            ' The new-row placeholder is off while the row goes in, so that an empty grid shows its
+            ' first row.
+            AssetTableDgv.AllowUserToAddRows = False
             Me.AssetData.AssetTable.AddAssetTableRow(AssetUp.年.Text & "/" & AssetUp.月.Text & "/" & AssetUp.日.Text, AssetUp.資産区分.Text, AssetUp.資産価値.Text, AssetUp.資産単位.Text, AssetUp.資産内容.Text, AssetUp.備考.Text)
+            AssetTableDgv.AllowUserToAddRows = True
             AssetTableDgv.Sort(AssetTableDgv.Columns(0), System.ComponentModel.ListSortDirection.Ascending)
 
             If AssetUp.資産区分.Text = "預貯金" Then
@@ -138,7 +145,6 @@ Public Class Asset
         Dim returnAssetUp As DialogResult
         Dim AssetUp As AssetUp
         Dim iRow As Integer
-        Dim rowAssetTable As AssetData.AssetTableRow
 
 
         ' ファイルが存在するなら
@@ -179,25 +185,7 @@ Public Class Asset
                     AssetTableDgv.Sort(AssetTableDgv.Columns(0), System.ComponentModel.ListSortDirection.Ascending)
                 End If
 
-                SumYokin = 0
-                SumFusai = 0
-
-                ' Each total row takes the sum of the matching rows that come before it in table
-                ' order. The total rows must therefore stay after the entries they cover.
-                For Each rowAssetTable In Me.AssetData.AssetTable
-
-
-                    If rowAssetTable.資産区分 = "預貯金合計" Then
-                        rowAssetTable.資産価値 = SumYokin
-                    ElseIf rowAssetTable.資産区分 = "預貯金" Then
-                        SumYokin = SumYokin + Integer.Parse(rowAssetTable.資産価値)
-                    End If
-                    If rowAssetTable.資産区分 = "負債合計" Then
-                        rowAssetTable.資産価値 = SumFusai
-                    ElseIf rowAssetTable.資産区分 = "負債" Then
-                        SumFusai = SumFusai + Integer.Parse(rowAssetTable.資産価値)
-                    End If
-                Next
+                Call SumUp()
 
             Else
                 MsgBox("レコードが１件もありません。追加ボタンをクリックして下さい。")
@@ -214,7 +202,6 @@ Public Class Asset
         Dim flg As Boolean = My.Computer.FileSystem.FileExists(filename)
         Dim lngJigyo As Long
         Dim iRow As Integer
-        Dim rowAssetTable As AssetData.AssetTableRow
 
         ' ファイルが存在するなら
         If flg = True Then
@@ -223,25 +210,13 @@ Public Class Asset
             If lngJigyo <> 0 Then
 
                 iRow = AssetTableDgv.CurrentRow.Index
-                ' Removing the grid row removes the bound table row. The totals are then rebuilt
-                ' and the file is rewritten straight away.
-                AssetTableDgv.Rows.RemoveAt(iRow)
-                SumYokin = 0
-                SumFusai = 0
-                For Each rowAssetTable In Me.AssetData.AssetTable
-
-
-                    If rowAssetTable.資産区分 = "預貯金合計" Then
-                        rowAssetTable.資産価値 = SumYokin
-                    ElseIf rowAssetTable.資産区分 = "預貯金" Then
-                        SumYokin = SumYokin + Integer.Parse(rowAssetTable.資産価値)
-                    End If
-                    If rowAssetTable.資産区分 = "負債合計" Then
-                        rowAssetTable.資産価値 = SumFusai
-                    ElseIf rowAssetTable.資産区分 = "負債" Then
-                        SumFusai = SumFusai + Integer.Parse(rowAssetTable.資産価値)
-                    End If
-                Next
+                ' Removing the row through the binding source removes the table row, with the
+                ' new-row placeholder off so that the current cell does not move onto it when the
+                ' last row goes. The totals are then rebuilt and the file is rewritten straight away.
+                AssetTableDgv.AllowUserToAddRows = False
+                AssetTableBindingSource.RemoveAt(iRow)
+                AssetTableDgv.AllowUserToAddRows = True
+                Call SumUp()
                 AssetWrite()
             Else
                 MsgBox("レコードが１件もありません。追加ボタンをクリックして下さい。")
@@ -261,6 +236,32 @@ Public Class Asset
     Private Sub btnOutput_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOutput.Click
 
         AssetWrite()
+
+    End Sub
+    ''' <summary>
+    ''' Both totals count every 預貯金 and 負債 row, wherever it sits in the table, so the sums are
+    ''' taken first and the total rows set after.
+    ''' </summary>
+    Private Sub SumUp()
+
+        Dim rowAssetTable As AssetData.AssetTableRow
+
+        SumYokin = 0
+        SumFusai = 0
+        For Each rowAssetTable In Me.AssetData.AssetTable
+            If rowAssetTable.資産区分 = "預貯金" Then
+                SumYokin = SumYokin + Integer.Parse(rowAssetTable.資産価値)
+            ElseIf rowAssetTable.資産区分 = "負債" Then
+                SumFusai = SumFusai + Integer.Parse(rowAssetTable.資産価値)
+            End If
+        Next
+        For Each rowAssetTable In Me.AssetData.AssetTable
+            If rowAssetTable.資産区分 = "預貯金合計" Then
+                rowAssetTable.資産価値 = SumYokin
+            ElseIf rowAssetTable.資産区分 = "負債合計" Then
+                rowAssetTable.資産価値 = SumFusai
+            End If
+        Next
 
     End Sub
     Private Sub AssetWrite()

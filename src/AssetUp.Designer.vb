@@ -232,7 +232,7 @@ Partial Class AssetUp
         '資産区分
         '
         Me.資産区分.DataSource = Me.PopUpDataSet1BindingSource
-        Me.資産区分.DisplayMember = "PopEvent.イベント区分"
+        Me.資産区分.DisplayMember = "イベント区分"
         Me.資産区分.ForeColor = System.Drawing.SystemColors.ControlDarkDark
         Me.資産区分.FormattingEnabled = True
         Me.資産区分.ImeMode = System.Windows.Forms.ImeMode.[On]
@@ -244,6 +244,7 @@ Partial Class AssetUp
         '
         'PopUpDataSet1BindingSource
         '
+        Me.PopUpDataSet1BindingSource.DataMember = "PopEvent"
         Me.PopUpDataSet1BindingSource.DataSource = Me.PopUpDataSet1
         Me.PopUpDataSet1BindingSource.Position = 0
         '

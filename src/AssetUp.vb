@@ -138,7 +138,7 @@ Public Class AssetUp
 
         End If
     End Sub
-    Private Sub 年_keypress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Me.KeyPress
+    Private Sub 年_keypress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles 年.KeyPress
         '数値以外でキーを押し下げする事が出来ないようにする
         If Char.IsDigit(e.KeyChar) = False Then
             e.Handled = True
@@ -158,8 +158,8 @@ Public Class AssetUp
             年.Text = "2007"
         End Try
 
-        '年の最小値は1900なのでそれ以下の値ならメッセージを表示する
-        If 年.Text < "1900" Then
+        '年の最小値は1900なのでそれ以下の値ならメッセージを表示する（数値として比較する）
+        If 年.Text < 1900 Then
             MsgBox("入力値が不正です。年を1900にします。")
             年.Text = "1900"
         End If

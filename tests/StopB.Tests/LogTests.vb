@@ -12,12 +12,6 @@ Public Class LogTests
         "花子,色々ゲーム,2,2026/12/03,10:00:00,3,次回頑張りましょう！,花子色々ゲーム2",
         "花子,色々ゲーム,2,2026/11/03,10:00:00,8,大変よく出来ました！,花子色々ゲーム2"}
 
-    ''' <summary>What a grid lists, a line a row, the placeholder row left out.</summary>
-    Private Shared Function Listed(g As DataGridView) As String()
-        Return Enumerable.Range(0, g.RowCount - 1).Select(
-            Function(i) String.Join(",", g.Rows(i).Cells.Cast(Of DataGridViewCell)().Select(Function(c) c.Value.ToString()))).ToArray()
-    End Function
-
     Private Shared Function Filter(f As StopB.Log, button As Button, text As String) As String()
         f.抽出文言.Text = text
         button.PerformClick()

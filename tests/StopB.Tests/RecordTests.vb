@@ -8,16 +8,6 @@ Public Class RecordTests
         "2024/12/31,旅行,温泉,箱根,170,65,63.58,121/079,",
         "2026/11/20,定期健診,健診,市民病院,170,60,63.58,125/082,"}
 
-    Private Shared Function Listed(g As DataGridView) As String()
-        Return Enumerable.Range(0, g.RowCount - 1).Select(
-            Function(i) String.Join(",", g.Rows(i).Cells.Cast(Of DataGridViewCell)().Select(Function(c) c.Value.ToString()))).ToArray()
-    End Function
-
-    ''' <summary>Raises a control's Leave event, as moving the focus away does.</summary>
-    Private Shared Sub LeaveField(c As Control)
-        GetType(Control).GetMethod("OnLeave", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
-    End Sub
-
     Private Shared Sub Fill(u As StopB.RecordUp, kind As String, content As String)
         u.記録区分.Text = kind
         u.記録内容.Text = content

@@ -71,6 +71,17 @@ Public MustInherit Class UiTest
         DirectCast(Ctl(f, name), Button).PerformClick()
     End Sub
 
+    ''' <summary>What a grid lists, a line a row, the placeholder row left out.</summary>
+    Protected Shared Function Listed(g As DataGridView) As String()
+        Return Enumerable.Range(0, g.RowCount - 1).Select(
+            Function(i) String.Join(",", g.Rows(i).Cells.Cast(Of DataGridViewCell)().Select(Function(c) c.Value.ToString()))).ToArray()
+    End Function
+
+    ''' <summary>Raises a control's Leave event, as moving the focus away does.</summary>
+    Protected Shared Sub LeaveField(c As Control)
+        GetType(Control).GetMethod("OnLeave", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
+    End Sub
+
     Protected Shared Sub WriteData(file As String, ParamArray lines As String())
         IO.File.WriteAllLines(file, lines, Text.Encoding.Default)
     End Sub
