@@ -169,5 +169,7 @@ Public MustInherit Class UiTest
         Next
         Environment.CurrentDirectory = OldDir
         Directory.Delete(Dir, True)
+        Dim never = Answers.Keys.Where(Function(t) Not Shown.Any(Function(f) f.GetType() Is t)).Select(Function(t) t.Name)
+        Assert.True(Not never.Any(), "never opened: " & String.Join(", ", never))
     End Sub
 End Class
