@@ -127,6 +127,7 @@ Public Class Key
         解答欄.Text = ""
         メッセージ.Text = ""
         所要時間.Text = ""
+        PassTime2 = 0                       '経過時間２=0
         解答欄.Focus()
     End Sub
 
@@ -168,8 +169,8 @@ Public Class Key
             メッセージ.Text = "正解です。"
             所要時間.Text = PassTime2.ToString
             OkCnt += 1
-            ' The reset happens here, so the two-second pause already counts against the next
-            ' question's limit.
+            ' The reset here keeps the two-second pause from timing out; Toi resets it again, so the
+            ' next question's limit counts from when it appears.
             PassTime2 = 0
         ElseIf SvAns = 解答欄.Text.ToUpper Then
             メッセージ.Text = "正解です。"

@@ -169,16 +169,25 @@ Public Class GameTests
                 f.btnChk.PerformClick()
                 Assert.Equal("正解です。", f.メッセージ.Text)
                 Pass(f, 2)
+                ' The time taken and the level's 6 s count from when the question appears.
+                f.解答欄.Text = Regex.Match(f.問題欄.Text, "　([A-Z])　").Groups(1).Value
+                f.btnChk.PerformClick()
+                Assert.Equal({"正解です。", "0"}, {f.メッセージ.Text, f.所要時間.Text})
+                Pass(f, 2)
                 f.解答欄.Text = If(f.問題欄.Text.Contains("　Q　"), "W", "Q")
                 f.btnChk.PerformClick()
                 Assert.Equal("不正解です。", f.メッセージ.Text)
-                Pass(f, 57)
+                Pass(f, 8)
+                Assert.Empty(Messages)
+                Pass(f, 1)
+                Assert.Equal({"残念・・・時間切れです。"}, Messages)
+                Pass(f, 46)
                 Assert.True(f.Visible)
                 Pass(f, 1)
             End Sub)
         Start()
         Press(Menu.btnKeyMenu)
-        AssertSession("キーボードゲーム", 1, "次回、がんばりましょう")
+        AssertSession("キーボードゲーム", 2, "次回、がんばりましょう")
     End Sub
 
     <Fact>
