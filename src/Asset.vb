@@ -151,9 +151,9 @@ Public Class Asset
         If flg = True Then
             ' ファイル長の算出
             lngJigyo = My.Computer.FileSystem.GetFileInfo(filename).Length
-            ' A non-empty file is the only check that there are rows to edit. The grid itself is
-            ' not checked.
-            If lngJigyo <> 0 Then
+            ' A file longer than the encoding's preamble is the only check that there are rows to
+            ' edit. The grid itself is not checked.
+            If lngJigyo > System.Text.Encoding.Default.GetPreamble().Length Then
 
                 ' CurrentRow must be set, or this throws. Cell values are written back through the
                 ' binding into AssetTable.
@@ -207,7 +207,7 @@ Public Class Asset
         If flg = True Then
             ' ファイル長の算出
             lngJigyo = My.Computer.FileSystem.GetFileInfo(filename).Length
-            If lngJigyo <> 0 Then
+            If lngJigyo > System.Text.Encoding.Default.GetPreamble().Length Then
 
                 iRow = AssetTableDgv.CurrentRow.Index
                 ' Removing the row through the binding source removes the table row, with the

@@ -165,8 +165,8 @@ Public Class Log
         sw1 = New System.IO.StreamWriter(fileBestName, False, System.Text.Encoding.Default)
 
         ' RowCount includes the grid's new-row placeholder, so stopping at cnt - 2 skips it. With
-        ' no data rows the file ends up empty, the rebuild below is skipped and LogTableBest keeps
-        ' its old rows.
+        ' no data rows the file holds no more than the encoding's preamble, the rebuild below is
+        ' skipped and LogTableBest keeps its old rows.
         For i = 0 To cnt - 2
             ' Cells(5) is 得点. The trailing zeros only pad the line; only the first four fields are
             ' read back.
@@ -201,7 +201,7 @@ Public Class Log
 
         If bExFlg = True Then
             iFileLen = My.Computer.FileSystem.GetFileInfo(fileBestName).Length
-            If iFileLen <> 0 Then
+            If iFileLen > System.Text.Encoding.Default.GetPreamble().Length Then
                 Dim sr As New System.IO.StreamReader(fileBestName, _
                                                     System.Text.Encoding.Default)
 
@@ -332,7 +332,7 @@ Public Class Log
 
         If bExFlg = True Then
             iFileLen = My.Computer.FileSystem.GetFileInfo(fileLogName).Length
-            If iFileLen <> 0 Then
+            If iFileLen > System.Text.Encoding.Default.GetPreamble().Length Then
                 '-----------------------------
                 '１件削除する
                 '-------------------------------

@@ -182,7 +182,7 @@ Public Class Record
 
             FileSize = My.Computer.FileSystem.GetFileInfo(FullPath).Length
 
-            If FileSize <> 0 Then
+            If FileSize > System.Text.Encoding.Default.GetPreamble().Length Then
 
                 ' An edit changes only the grid. The file is rewritten later, by the Return or
                 ' Output buttons.
@@ -246,7 +246,7 @@ Public Class Record
 
             FileSize = My.Computer.FileSystem.GetFileInfo(FullPath).Length
 
-            If FileSize <> 0 Then
+            If FileSize > System.Text.Encoding.Default.GetPreamble().Length Then
                 ' A delete, unlike an edit, rewrites the file at once.
                 RowIndex = Me.RecordDgv.CurrentRow.Index
                 ' The row goes through the binding source, with the new-row placeholder off so

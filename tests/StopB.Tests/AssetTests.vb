@@ -70,6 +70,19 @@ Public Class AssetTests
     End Sub
 
     <Fact>
+    Public Sub EmptiedLedgerHasNoRowToDelete()
+        WriteData(AssetFile, Rows(0))
+        OnOpen(Of StopB.Asset)(Sub(f)
+                                   f.btnAssetDel.PerformClick()
+                                   f.btnAssetDel.PerformClick()
+                               End Sub)
+        Start()
+        Press(Menu.btnAsset)
+        Assert.Empty(ReadData(AssetFile))
+        Assert.Equal({"レコードが１件もありません。追加ボタンをクリックして下さい。"}, Messages)
+    End Sub
+
+    <Fact>
     Public Sub AssetUpChecksItsFields()
         Dim typed As New List(Of Boolean)
         OnOpen(Of StopB.AssetUp)(

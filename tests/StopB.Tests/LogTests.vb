@@ -55,4 +55,21 @@ Public Class LogTests
         Assert.Equal(lines.OrderBy(Function(r) r), best.OrderBy(Function(r) r))
         Assert.Equal(lines.Where(Function(r) r.StartsWith("花子")).OrderBy(Function(r) r), bestHanako.OrderBy(Function(r) r))
     End Sub
+
+    <Fact>
+    Public Sub EmptiedHistoryHasNoRowToDeleteAndNoBestScores()
+        WriteData(LogFile, Rows(0))
+        Dim best As String() = Nothing
+        OnOpen(Of StopB.LogBest)(Sub(b) best = Listed(b.LogTableBestDgv))
+        OnOpen(Of StopB.Log)(Sub(f)
+                                 f.btnDel.PerformClick()
+                                 f.btnDel.PerformClick()
+                                 f.btnBest.PerformClick()
+                             End Sub)
+        Start()
+        Press(Menu.btnLog)
+        Assert.Equal({"レコードが１件もありません。追加ボタンをクリックして下さい。"}, Messages)
+        Assert.Empty(best)
+        Assert.Empty(ReadData("C:\StopB\LogBest.txt"))
+    End Sub
 End Class

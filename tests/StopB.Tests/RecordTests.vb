@@ -65,6 +65,20 @@ Public Class RecordTests
     End Sub
 
     <Fact>
+    Public Sub EmptiedDiaryHasNoRowToEditOrDelete()
+        WriteData(RecordFile, Rows(0))
+        OnOpen(Of StopB.Record)(Sub(f)
+                                    f.btnRecordDel.PerformClick()
+                                    f.btnRecordDel.PerformClick()
+                                    f.btnRecordUp.PerformClick()
+                                End Sub)
+        Start()
+        Press(Menu.btnRecord)
+        Assert.Empty(ReadData(RecordFile))
+        Assert.Equal(Enumerable.Repeat("レコードが１件もありません。追加ボタンをクリックして下さい。", 2), Messages)
+    End Sub
+
+    <Fact>
     Public Sub FiltersFindTheirRowsAndExportThem()
         WriteData(RecordFile, Rows)
         Dim found As New List(Of String())
