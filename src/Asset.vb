@@ -117,6 +117,7 @@ Public Class Asset
                 SumFusai = SumFusai + Integer.Parse(AssetUp.資産価値.Text)
             End If
         End If
+        AssetUp.Dispose()
 
         ' This runs even when the dialog is cancelled. It only rewrites the total rows with the
         ' current sums.
@@ -184,6 +185,7 @@ Public Class Asset
                     AssetTableDgv.Rows(iRow).Cells(5).Value = AssetUp.備考.Text
                     AssetTableDgv.Sort(AssetTableDgv.Columns(0), System.ComponentModel.ListSortDirection.Ascending)
                 End If
+                AssetUp.Dispose()
 
                 Call SumUp()
 

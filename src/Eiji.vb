@@ -225,12 +225,14 @@ Public Class Eiji
         Dim GaveOverForm As New GameOver(msgset)
 
         GaveOverForm.ShowDialog()
+        GaveOverForm.Dispose()
 
     End Sub
 
     Private Sub btnEijiMan_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEijiMan.Click
         Dim ManuForm As New EijiManu
         ManuForm.ShowDialog()
+        ManuForm.Dispose()
     End Sub
 
     Private Sub Timer2_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer2.Tick

@@ -110,7 +110,9 @@ Public Class Iro
                         OkCnt += 1
                     End If
                 End If
+                IroA.Dispose()
             End If
+            IroQ.Dispose()
         Next
 
         If wkSwReturn = "NG" Then
@@ -132,6 +134,7 @@ Public Class Iro
 
         Dim GameOver As New GameOver(Ans)
         GameOver.ShowDialog()
+        GameOver.Dispose()
 
         Timer1.Start()
 
@@ -189,6 +192,7 @@ Public Class Iro
     Private Sub btnIroMan_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnIroMan.Click
         Dim iroManu As New IroManu
         iroManu.ShowDialog()
+        iroManu.Dispose()
     End Sub
 
     ''' <summary>

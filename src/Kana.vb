@@ -189,6 +189,7 @@ Public Class Kana
         Dim loh As New GameOver(resWk)
 
         loh.ShowDialog()
+        loh.Dispose()
 
     End Sub
     Private Sub btnKanaMan_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnKanaMan.Click
@@ -196,6 +197,7 @@ Public Class Kana
         Dim loh As New KanaManu
 
         loh.ShowDialog()
+        loh.Dispose()
 
     End Sub
     Private Sub Timer2_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer2.Tick

@@ -252,6 +252,7 @@ Public Class Key
 
         Dim frm As New GameOver(LogMeg)
         frm.ShowDialog()
+        frm.Dispose()
 
     End Sub
 
@@ -259,6 +260,7 @@ Public Class Key
         'Keyマニュアルフォーム呼び出し
         Dim frm As New KeyManu()
         frm.ShowDialog()
+        frm.Dispose()
     End Sub
 
     '-------------------------------------------------

@@ -25,6 +25,7 @@ Public Class KeyMenu
         ' ShowDialog still pumps messages on this thread, so the keys would keep changing behind
         ' the dialog if the timer were not stopped.
         frm.ShowDialog()    'フォームの起動
+        frm.Dispose()       'フォームの破棄
         ' passtime is not reset, so the lit key carries on from where it stopped.
         Timer1.Start() 'タイマーイベントの再起動
 
@@ -48,6 +49,7 @@ Public Class KeyMenu
         Timer1.Stop() 'タイマーイベントの一時差し止め
         Dim frm As New Time2  'インスタンスの作成
         frm.ShowDialog()      'フォームの起動
+        frm.Dispose()         'フォームの破棄
         Timer1.Start() 'タイマーイベントの再起動
     End Sub
 
@@ -59,6 +61,7 @@ Public Class KeyMenu
         Timer1.Stop() 'タイマーイベントの一時差し止め
         Dim frm As New Key  'インスタンスの作成
         frm.ShowDialog()      'フォームの起動
+        frm.Dispose()         'フォームの破棄
         Timer1.Start() 'タイマーイベントの再起動
     End Sub
 
@@ -70,6 +73,7 @@ Public Class KeyMenu
         Timer1.Stop()           'タイマーイベントの一時差し止め
         Dim frm As New TimeManu   'インスタンスの作成
         frm.ShowDialog()           'フォームの起動
+        frm.Dispose()              'フォームの破棄
         Timer1.Start()          'タイマーイベントの再起動
 
     End Sub

@@ -175,6 +175,7 @@ Public Class Kioku
         Message = OkCnt.ToString + "問正解です。" & monologue
         Dim frm As New GameOver(Message)
         frm.ShowDialog()
+        frm.Dispose()
     End Sub
 
     Private Sub Timer2_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer2.Tick

@@ -315,6 +315,7 @@ Public Class Log
         ' The best file is fully written and closed before this window opens.
         objFrmBest = New LogBest()
         objFrmBest.ShowDialog()
+        objFrmBest.Dispose()
 
     End Sub
 

@@ -226,12 +226,14 @@ Public Class MinMax
         Msg = CntTot.Text & "問正解です。" & msg2
         Dim dlg As GameOver = New GameOver(Msg)
         dlg.ShowDialog()
+        dlg.Dispose()
     End Sub
 
     '訓練説明
     Private Sub btnMinMaxMan_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnMinMaxMan.Click
         Dim dlg As MinMaxManu = New MinMaxManu()
         dlg.ShowDialog()
+        dlg.Dispose()
     End Sub
 
     '回答後の待機

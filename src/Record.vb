@@ -140,6 +140,7 @@ Public Class Record
             RecordDgv.AllowUserToAddRows = True
             Me.RecordDgv.Sort(RecordDgv.Columns(0), System.ComponentModel.ListSortDirection.Ascending)
         End If
+        RecordPop.Dispose()
 
 
         RowCount = RecordDgv.RowCount
@@ -222,6 +223,7 @@ Public Class Record
                     Me.RecordDgv.Sort(RecordDgv.Columns(0), System.ComponentModel.ListSortDirection.Ascending)
 
                 End If
+                RecordPop.Dispose()
 
             Else
                 MsgBox("レコードが１件もありません。追加ボタンをクリックして下さい。")

@@ -140,6 +140,7 @@ Public Class Suji2
         Dim frm As New Suji2Manu()
 
         frm.ShowDialog()
+        frm.Dispose()
 
     End Sub
     Private Sub LogWrite()
@@ -189,6 +190,7 @@ Public Class Suji2
         Message = OkCnt.ToString + "問正解です。" & monologue
         Dim frm As New GameOver(Message)
         frm.ShowDialog()
+        frm.Dispose()
     End Sub
 
     Private Sub Timer2_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer2.Tick

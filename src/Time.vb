@@ -180,6 +180,7 @@ Public Class Time
         'タイマー用マニュアル画面を開く
         Dim frmA As New TimeManu
         frmA.ShowDialog()
+        frmA.Dispose()
 
     End Sub
 

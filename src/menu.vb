@@ -86,6 +86,7 @@ Public Class menu
 
         Dim f As New Suji1
         f.ShowDialog()
+        f.Dispose()
 
         'プログレスバータイマースタート
         TimeStart()
@@ -99,6 +100,7 @@ Public Class menu
 
         Dim f As New Log
         f.ShowDialog()
+        f.Dispose()
 
         'プログレスバータイマースタート
         TimeStart()
@@ -112,6 +114,7 @@ Public Class menu
 
         Dim f As New Suji2
         f.ShowDialog()
+        f.Dispose()
 
         'プログレスバータイマースタート
         TimeStart()
@@ -125,6 +128,7 @@ Public Class menu
 
         Dim f As New Eiji
         f.ShowDialog()
+        f.Dispose()
 
         'プログレスバータイマースタート
         TimeStart()
@@ -138,6 +142,7 @@ Public Class menu
 
         Dim f As New Kana
         f.ShowDialog()
+        f.Dispose()
 
         'プログレスバータイマースタート
         TimeStart()
@@ -153,6 +158,7 @@ Public Class menu
 
         Dim f As New Iro
         f.ShowDialog()
+        f.Dispose()
 
         'プログレスバータイマースタート
         TimeStart()
@@ -166,6 +172,7 @@ Public Class menu
 
         Dim f As New Kioku
         f.ShowDialog()
+        f.Dispose()
 
         'プログレスバータイマースタート
         TimeStart()
@@ -179,6 +186,7 @@ Public Class menu
 
         Dim f As New Record
         f.ShowDialog()
+        f.Dispose()
 
         'プログレスバータイマースタート
         TimeStart()
@@ -308,6 +316,7 @@ Public Class menu
 
         Dim f As New MinMax
         f.ShowDialog()
+        f.Dispose()
 
         'プログレスバータイマースタート
         TimeStart()
@@ -387,6 +396,7 @@ Public Class menu
 
         Dim f As New Asset
         f.ShowDialog()
+        f.Dispose()
 
         'プログレスバータイマースタート
         TimeStart()
@@ -400,6 +410,7 @@ Public Class menu
 
         Dim f As New KeyMenu
         f.ShowDialog()
+        f.Dispose()
 
         'プログレスバータイマースタート
         TimeStart()

@@ -171,5 +171,7 @@ Public MustInherit Class UiTest
         Directory.Delete(Dir, True)
         Dim never = Answers.Keys.Where(Function(t) Not Shown.Any(Function(f) f.GetType() Is t)).Select(Function(t) t.Name)
         Assert.True(Not never.Any(), "never opened: " & String.Join(", ", never))
+        Dim kept = Shown.Where(Function(f) Not f.IsDisposed).Select(Function(f) f.GetType().Name)
+        Assert.True(Not kept.Any(), "never disposed: " & String.Join(", ", kept))
     End Sub
 End Class
