@@ -79,7 +79,7 @@ Public Class AssetTests
         Start()
         Press(Menu.btnAsset)
         Assert.Empty(ReadData(AssetFile))
-        Assert.Equal({"レコードが１件もありません。追加ボタンをクリックして下さい。"}, Messages)
+        Assert.Equal({NoRecords}, Messages)
     End Sub
 
     <Fact>

@@ -68,7 +68,7 @@ Public Class LogTests
                              End Sub)
         Start()
         Press(Menu.btnLog)
-        Assert.Equal({"レコードが１件もありません。追加ボタンをクリックして下さい。"}, Messages)
+        Assert.Equal({NoRecords}, Messages)
         Assert.Empty(best)
         Assert.Empty(ReadData("C:\StopB\LogBest.txt"))
     End Sub

@@ -75,7 +75,7 @@ Public Class RecordTests
         Start()
         Press(Menu.btnRecord)
         Assert.Empty(ReadData(RecordFile))
-        Assert.Equal(Enumerable.Repeat("レコードが１件もありません。追加ボタンをクリックして下さい。", 2), Messages)
+        Assert.Equal(Enumerable.Repeat(NoRecords, 2), Messages)
     End Sub
 
     <Fact>

@@ -12,6 +12,8 @@ Public MustInherit Class UiTest
     Implements IDisposable
 
     Protected Const LogFile As String = "C:\StopB\Log.txt"
+    ''' <summary>What 削除 and 更新 say when the data file holds no row.</summary>
+    Protected Const NoRecords As String = "レコードが１件もありません。追加ボタンをクリックして下さい。"
 
     Private ReadOnly OldDir As String = Environment.CurrentDirectory
     Private ReadOnly Dir As String = Path.Combine(Path.GetTempPath(), "StopB-" & Guid.NewGuid().ToString("N"))
