@@ -45,7 +45,7 @@ Public Class Eiji
                 Dim DataItems() As String
 
                 ' Reads with the same default encoding that LogWrite uses.
-                Dim sr As New System.IO.StreamReader(LogFileName, System.Text.Encoding.Default)
+                Using sr As New System.IO.StreamReader(LogFileName, System.Text.Encoding.Default)
                 Do While sr.Peek() >= 0
                     ReadTextData = sr.ReadLine()
                     DataItems = ReadTextData.Split(CType(Separator, Char))
@@ -54,7 +54,7 @@ Public Class Eiji
                                                        DataItems(4).ToString, DataItems(5).ToString, _
                                                        DataItems(6).ToString, DataItems(7).ToString)
                 Loop
-                sr.Close()
+                End Using
 
             Else
             End If
@@ -118,9 +118,12 @@ Public Class Eiji
             Me.Close()
 
         ElseIf PassTime > 9 Then
+            ' The timer stops while the box is open, so that no tick runs beneath it.
             PassTime = 0
+            Timer1.Stop()
             MsgBox("残念・・・時間切れです。")
             Call Toi()
+            Timer1.Start()
         Else
 
         End If
@@ -128,6 +131,9 @@ Public Class Eiji
     End Sub
 
     Private Sub btnChk_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnChk.Click
+
+        ' A check counts only while a question runs, not before Start nor during the pause.
+        If Not Timer1.Enabled Then Exit Sub
 
         ' Stopping here freezes PassTime, so the shown time is the seconds spent on this question.
         Timer1.Stop()
@@ -149,7 +155,9 @@ Public Class Eiji
                 所要時間.Text = "99"
             End If
         End If
-        ' Timer2 keeps the overall clock running during the result pause.
+        ' Timer2 keeps the overall clock running during the result pause, which counts its two
+        ' ticks from here.
+        PassTime = 0
         Timer2.Start()
 
     End Sub
@@ -191,12 +199,12 @@ Public Class Eiji
 
         Dim ItemRow As LogData.LogTableRow
 
-        ' The first ten characters of the culture's date text are kept, so this field depends on
-        ' the system date format.
-        dayset = Date.Today.ToString.Substring(0, 10)
+        dayset = Date.Today.ToString("yyyy/MM/dd")
         timeset = Date.Now.ToString("yyyy/MM/dd HH:mm:ss")
         ' In "yyyy/MM/dd HH:mm:ss" the time starts at index 11 and is 8 characters long.
         timeset = timeset.Substring(11, 8)
+        ' A comma in the name would split the row, so it is written full-width.
+        名前.Text = 名前.Text.Replace(",", "，")
         LogData1.LogTable.AddLogTableRow(名前.Text, "アフターミー・英字", _
             難易度.Text, _
             dayset, timeset, OkCnt.ToString, msg, 名前.Text & "アフターミー・英字" & 難易度.Text)

@@ -9,7 +9,7 @@ Public Class Iro
             Color.DarkOrange, Color.DarkTurquoise, Color.DeepPink, Color.DarkRed, Color.Firebrick, _
             Color.Gray, Color.GreenYellow, Color.Goldenrod, Color.Ivory, Color.LavenderBlush, Color.LemonChiffon, _
             Color.LightPink, Color.LightSalmon, Color.LightSteelBlue, Color.Lime, Color.Linen, Color.Maroon, _
-            Color.MediumAquamarine, Color.MediumPurple, Color.MediumVioletRed, Color.MistyRose, Color.MintCream, _
+            Color.MediumAquamarine, Color.MediumPurple, Color.MediumVioletRed, Color.Plum, Color.MintCream, _
             Color.Moccasin, Color.OldLace, Color.Orchid, Color.PaleTurquoise, Color.PapayaWhip, Color.PeachPuff, _
             Color.Peru, Color.SaddleBrown, Color.Salmon, Color.SeaShell, Color.Sienna, Color.SpringGreen, _
             Color.BurlyWood, Color.Turquoise, Color.Tan, Color.Teal, Color.SteelBlue}
@@ -39,7 +39,7 @@ Public Class Iro
             ' An empty file is skipped, so the table starts with no rows.
             If lLength = 0 Then
             Else
-                Dim sr As New System.IO.StreamReader(LogPath, System.Text.Encoding.Default)
+                Using sr As New System.IO.StreamReader(LogPath, System.Text.Encoding.Default)
                 While sr.Peek() >= 0
                     Dim line As String = sr.ReadLine()
                     Dim fld() As String = line.Split(sComment)
@@ -47,7 +47,7 @@ Public Class Iro
                     ' throws. Any fields past the eighth are dropped.
                     Me.LogData1.LogTable.AddLogTableRow(fld(0).ToString, fld(1).ToString, fld(2).ToString, fld(3).ToString, fld(4).ToString, fld(5).ToString, fld(6).ToString, fld(7).ToString)
                 End While
-                sr.Close()
+                End Using
             End If
         End If
 
@@ -115,7 +115,9 @@ Public Class Iro
             IroQ.Dispose()
         Next
 
+        ' A round left with 戻る closes the form with no result.
         If wkSwReturn = "NG" Then
+            Exit Sub
         Else
             LogWrite()
         End If
@@ -165,13 +167,13 @@ Public Class Iro
             Dim Rec As String
             Dim Key As String
             Dim TODAY As String
-            ' This takes the first ten characters of the culture's date text. That is only the
-            ' date part when the culture writes a ten-character date first.
-            TODAY = Date.Today.ToString.Substring(0, 10)
+            TODAY = Date.Today.ToString("yyyy/MM/dd")
             Key = DateTime.Now.ToString("yyyy/MM/dd HH:mm:ss")
             ' Characters 11 to 18 of the fixed pattern yyyy/MM/dd HH:mm:ss are the time. For
             ' example, "…/dd 14:05:09" gives "14:05:09".
             Key = Key.Substring(11, 8)
+            ' A comma in the name would split the row, so it is written full-width.
+            Me.名前.Text = Me.名前.Text.Replace(",", "，")
             Me.LogData1.LogTable.AddLogTableRow( _
                            Me.名前.Text, _
                            LOG_ITEM, _

@@ -6,8 +6,8 @@ Public Class IroA
     '////////////////////////////////////////////////////////////////////////////////////////////////////////////////
     Dim PassTime As Integer = 1                        '///経過時間
     ''' <summary>
-    ''' Holds 80 colours, so a valid index runs from 0 to 79. MistyRose appears at both 20 and 61,
-    ''' so two different indices do not always give two different colours.
+    ''' Holds 80 different colours, so a valid index runs from 0 to 79 and two different indices
+    ''' give two different colours.
     ''' </summary>
     Dim WkIro() As Color                               '///配置された色
 
@@ -55,7 +55,7 @@ Public Class IroA
                 Color.Lime, Color.Linen, _
                 Color.Maroon, Color.MediumAquamarine, _
                 Color.MediumPurple, Color.MediumVioletRed, _
-                Color.MistyRose, Color.MintCream, _
+                Color.Plum, Color.MintCream, _
                 Color.Moccasin, Color.OldLace, _
                 Color.Orchid, Color.PaleTurquoise, _
                 Color.PapayaWhip, Color.PeachPuff, _

@@ -65,7 +65,7 @@ Public Class IroQ
                 ,Color.MediumAquamarine _
                 ,Color.MediumPurple _
                 ,Color.MediumVioletRed _
-                ,Color.MistyRose _
+                ,Color.Plum _
                 ,Color.MintCream _
                 ,Color.Moccasin _
                 ,Color.OldLace _
@@ -88,6 +88,12 @@ Public Class IroQ
     ''' Seconds shown on the bar. It starts at 1 so the bar is not empty when the screen opens.
     ''' </summary>
     Dim PassTime As Integer = 1
+
+    ''' <summary>
+    ''' One generator serves the whole form: generators made within the same clock tick share
+    ''' their seed and would draw the same numbers.
+    ''' </summary>
+    Dim rnd As New Random
 
     ''' <summary>
     ''' Only a0 is read. It is the level, compared later against "1" to "5".
@@ -128,7 +134,6 @@ Public Class IroQ
         Dim crIroH As Color
         Dim crIroI As Color
 
-        Dim rnd As New Random
 
         Timer1.Interval = 1000
         Timer1.Start()
@@ -265,7 +270,6 @@ Public Class IroQ
                   , ByVal No3 As String _
                   , ByVal No4 As String) As String
 
-        Dim rnd As New Random
         Dim wkIroNo As String
         Do Until 1 = 0
             wkIroNo = rnd.Next(0, 80).ToString
@@ -286,7 +290,6 @@ Public Class IroQ
                , ByVal No3 As String _
                , ByVal No4 As String) As String
 
-        Dim rnd As New Random
         Dim wkIroNo As String
         Do Until 1 = 0
             wkIroNo = rnd.Next(0, 80).ToString
@@ -309,7 +312,6 @@ Public Class IroQ
             , ByVal No3 As String _
             , ByVal No4 As String) As String
 
-        Dim rnd As New Random
         Dim wkIroNo As String
         Do Until 1 = 0
             wkIroNo = rnd.Next(0, 80).ToString
@@ -334,7 +336,6 @@ Public Class IroQ
                , ByVal No3 As String _
                , ByVal No4 As String) As String
 
-        Dim rnd As New Random
         Dim wkIroNo As String
         Do Until 1 = 0
             wkIroNo = rnd.Next(0, 80).ToString

@@ -38,7 +38,7 @@ Public Class Kana
             If b = 0 Then
                 '処理なし
             Else
-                Dim sr As New System.IO.StreamReader(wkFileName, System.Text.Encoding.Default)
+                Using sr As New System.IO.StreamReader(wkFileName, System.Text.Encoding.Default)
                 Do While sr.Peek() >= 0
                     WkReadLine = sr.ReadLine
 
@@ -48,7 +48,7 @@ Public Class Kana
                     ' order that LogWrite writes.
                     Me.LogData1.LogTable.AddLogTableRow(WkSports(0).ToString(), WkSports(1).ToString(), WkSports(2).ToString(), WkSports(3).ToString(), WkSports(4).ToString(), WkSports(5).ToString(), WkSports(6).ToString(), WkSports(7).ToString())
                 Loop
-                sr.Close()
+                End Using
 
             End If
         End If
@@ -107,13 +107,19 @@ Public Class Kana
             Call LogWrite()
             Me.Close()
         ElseIf PassTime > 9 Then
+            ' The timer stops while the box is open, so that no tick runs beneath it.
             PassTime = 0
+            Timer1.Stop()
             MsgBox("残念・・・時間切れです。")
             Call toi()
+            Timer1.Start()
         End If
     End Sub
 
     Private Sub btnChk_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnChk.Click
+
+        ' A check counts only while a question runs, not before Start nor during the pause.
+        If Not Timer1.Enabled Then Exit Sub
 
         ' The question clock stops so that Timer2 can run the feedback pause.
         Timer1.Stop()
@@ -127,6 +133,8 @@ Public Class Kana
             所要時間.Text = "99"
         End If
 
+        ' The pause counts its two ticks from here.
+        PassTime = 0
         Timer2.Start()
 
     End Sub
@@ -159,12 +167,14 @@ Public Class Kana
         Dim wkHdu As String
         Dim wkHm As String
 
-        wkHdu = Date.Today.ToString.Substring(0, 10)
+        wkHdu = Date.Today.ToString("yyyy/MM/dd")
 
         wkHm = Date.Now.ToString("yyyy/MM/dd HH:mm:ss")
         ' The date plus a space is 11 characters, so this keeps the eight HH:mm:ss characters.
         wkHm = wkHm.Substring(11, 8)
 
+        ' A comma in the name would split the row, so it is written full-width.
+        名前.Text = 名前.Text.Replace(",", "，")
         LogData1.LogTable.AddLogTableRow(名前.Text, "アフターミー・かな", 難易度.Text, wkHdu, wkHm, OkCnt.ToString, Conmg, 名前.Text & "アフターミー・かな" & 難易度.Text)
 
         For Each pi In LogData1.LogTable

@@ -66,7 +66,7 @@ Public Class Key
             'データが存在するときはログファイル読み込み
             If LogData <> 0 Then
                 'ログファイル読み込み
-                Dim sr As New System.IO.StreamReader(LogFilePath, System.Text.Encoding.Default)
+                Using sr As New System.IO.StreamReader(LogFilePath, System.Text.Encoding.Default)
                 ' Each line needs at least eight comma-separated fields or WkData(7) throws, and a
                 ' comma inside a field shifts every later field.
                 While sr.Peek() >= 0
@@ -77,7 +77,7 @@ Public Class Key
                     'ステージテーブルにログファイルデータセット
                     LogData1.LogTable.AddLogTableRow(WkData(0).ToString, WkData(1).ToString, WkData(2).ToString, WkData(3).ToString, WkData(4).ToString, WkData(5).ToString, WkData(6).ToString, WkData(7).ToString)
                 End While
-                sr.Close()
+                End Using
             End If
         End If
     End Sub
@@ -151,11 +151,14 @@ Public Class Key
             Me.Close()
         ElseIf PassTime2 > LimitTime Then
             'タイムアップ
+            ' The timer stops while the box is open, so that no tick runs beneath it.
             PassTime2 = 0
+            Timer1.Stop()
             MsgBox("残念・・・時間切れです。")
             所要時間.Text = "99"
             メッセージ.Text = "時間切れです。"
             Call Toi()
+            Timer1.Start()
         End If
     End Sub
 
@@ -163,6 +166,8 @@ Public Class Key
     'チェックボタン処理
     '-------------------------------------------------
     Private Sub btnChk_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnChk.Click
+        ' A check counts only while a question is shown, not before Start nor during the pause.
+        If Not Timer1.Enabled OrElse Timer2.Enabled Then Exit Sub
         ' SvAns is always an uppercase letter, so a lowercase answer passes the second test; any
         ' extra character fails both.
         If SvAns = 解答欄.Text Then
@@ -212,7 +217,7 @@ Public Class Key
         'ログデータ作成
         ''--------------------------------------------------
         '１.日付
-        WkDt = Date.Today.ToString.Substring(0, 10)
+        WkDt = Date.Today.ToString("yyyy/MM/dd")
 
         '２．時間
         WkTime = Date.Now.ToString("yyyy/MM/dd HH:mm:ss")
@@ -230,6 +235,8 @@ Public Class Key
         End If
 
         '4.ログデータテーブル作成
+        ' A comma in the name would split the row, so it is written full-width.
+        名前.Text = 名前.Text.Replace(",", "，")
         LogData1.LogTable.AddLogTableRow(名前.Text, "キーボードゲーム", 難易度.Text, _
                                          WkDt, WkTime, OkCnt.ToString, Dis, 名前.Text & "キーボードゲーム" & 難易度.Text)
 

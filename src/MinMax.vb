@@ -31,7 +31,7 @@ Public Class MinMax
             Dim temp2 As Long = My.Computer.FileSystem.GetFileInfo(fn).Length
             If Not temp2 = 0 Then
                 ' The encoding must match the writer in LogWrite.
-                Dim reader As New System.IO.StreamReader(fn, System.Text.Encoding.Default)
+                Using reader As New System.IO.StreamReader(fn, System.Text.Encoding.Default)
                 While reader.Peek() >= 0
                     logline = reader.ReadLine() '１行読み込む
                     logitems = logline.Split(CChar(D)) 'D部分で分割する
@@ -40,7 +40,7 @@ Public Class MinMax
                     LogData1.LogTable.AddLogTableRow(logitems(0).ToString, logitems(1).ToString, logitems(2).ToString, logitems(3).ToString, _
                                                      logitems(4).ToString, logitems(5).ToString, logitems(6).ToString, logitems(7).ToString)
                 End While
-                reader.Close()
+                End Using
             End If
         End If
 
@@ -65,6 +65,9 @@ Public Class MinMax
             i = 15
         End If
 
+        ' A new start counts from zero again, as the labels do.
+        CntMin9 = 0 : CntMax9 = 0 : CntTot9 = 0
+        PassTimeAll = 0 : PassTimeQ = 0
         CntMin.Text = "0"
         CntMax.Text = "0"
         CntTot.Text = "0"
@@ -136,15 +139,20 @@ Public Class MinMax
             LogWrite()
             Close()
         ElseIf PassTimeQ > 10 Then          '次の問題へ
+            ' The timer stops while the box is open, so that no tick runs beneath it.
             PassTimeQ = 0
+            Timer1.Stop()
             MsgBox("時間切れです。次の問題に行きます。")
             start()
+            Timer1.Start()
         End If
 
     End Sub
 
     'チェック
     Private Sub btnChk_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnChk.Click
+        ' A check counts only while a question runs, not before Start nor during the pause.
+        If Not Timer1.Enabled Then Exit Sub
         ' Timer1 pauses so feedback time does not count against the question. Timer2 still
         ' advances the overall minute.
         Timer1.Stop()                       '回答時間カウント一旦停止
@@ -198,9 +206,7 @@ Public Class MinMax
 
         '日付取得
         Dim SysDT As Date = DateTime.Today
-        ' The date text comes from the current culture's format. Substring assumes its first 10
-        ' characters are the date.
-        tDateStr = SysDT.ToString().Substring(0, 10)
+        tDateStr = SysDT.ToString("yyyy/MM/dd")
 
         '時刻取得
         SysDT = DateTime.Now
@@ -216,6 +222,8 @@ Public Class MinMax
         End If
 
         '新しいレコードをログファイルに書込
+        ' A comma in the name would split the row, so it is written full-width.
+        名前.Text = 名前.Text.Replace(",", "，")
         LogData1.LogTable.AddLogTableRow(名前.Text, "MinMax", 難易度.Text, tDateStr, Hikisu, CntTot.Text, msg2, 名前.Text & "MinMax" & 難易度.Text)
         For Each r In LogData1.LogTable
             logline = r.名前.ToString() & "," & r.区分１.ToString() & "," & r.区分２.ToString() & "," & r.日付.ToString() & "," & r.時間.ToString() & "," & r.得点.ToString() & "," & r.備考.ToString() & "," & r.SortKey.ToString()

@@ -19,7 +19,7 @@ Public Class Suji2
             If li = 0 Then
                 Exit Sub
             End If
-            Dim sr As New System.IO.StreamReader(LogFile, System.Text.Encoding.Default)
+            Using sr As New System.IO.StreamReader(LogFile, System.Text.Encoding.Default)
             Do While sr.Peek() >= 0
                 rec = sr.ReadLine
                 ' Each line needs at least eight comma-separated fields or the row add throws, and
@@ -27,7 +27,7 @@ Public Class Suji2
                 ss = rec.Split(D1)
                 LogData1.LogTable.AddLogTableRow(ss(0).ToString, ss(1).ToString, ss(2).ToString, ss(3).ToString, ss(4).ToString, ss(5).ToString, ss(6).ToString, ss(7).ToString)
             Loop
-            sr.Close()
+            End Using
         End If
 
     End Sub
@@ -100,15 +100,21 @@ Public Class Suji2
         ElseIf PassTime > 9 Then
 
             ' After 10 ticks on one question it counts as timed out and a new question is drawn.
+            ' The timer stops while the box is open, so that no tick runs beneath it.
             PassTime = 0
+            Timer1.Stop()
 
             MsgBox("残念・・・時間切れです。")
 
             Call Toi()
+            Timer1.Start()
 
         End If
     End Sub
     Private Sub btnChk_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnChk.Click
+
+        ' A check counts only while a question runs, not before Start nor during the pause.
+        If Not Timer1.Enabled Then Exit Sub
 
         ' Only the question countdown stops, so Timer2 keeps the session clock moving during the
         ' feedback pause.
@@ -124,6 +130,8 @@ Public Class Suji2
             所要時間.Text = "99"
         End If
 
+        ' The pause counts its three ticks from here.
+        PassTime = 0
         Timer2.Start()
 
     End Sub
@@ -167,13 +175,14 @@ Public Class Suji2
 
         Dim row As LogData.LogTableRow
 
-        ' This takes the first ten characters of the current culture's date text.
-        Dim TodayStr As String = DateTime.Today.ToString.Substring(0, 10)
+        Dim TodayStr As String = DateTime.Today.ToString("yyyy/MM/dd")
         Dim TimeStr As String = DateTime.Now.ToString("yyyy/MM/dd HH:mm:ss")
         ' Characters 11 to 18 of "yyyy/MM/dd HH:mm:ss" are the HH:mm:ss part.
         TimeStr = TimeStr.Substring(11, 8)
 
 
+        ' A comma in the name would split the row, so it is written full-width.
+        名前.Text = 名前.Text.Replace(",", "，")
         LogData1.LogTable.AddLogTableRow(名前.Text, "アフターミー・数字", 難易度.Text, TodayStr, TimeStr, OkCnt.ToString, monologue, 名前.Text + "アフターミー・数字" + 難易度.Text)
 
 

@@ -21,7 +21,7 @@ Public Class Time
             If My.Computer.FileSystem.GetFileInfo(FName).Length = 0 Then
                 '何もしない
             Else
-                Dim sr As New System.IO.StreamReader(FName, System.Text.Encoding.Default)
+                Using sr As New System.IO.StreamReader(FName, System.Text.Encoding.Default)
                 ' Each line needs at least eight comma-separated fields in LogWrite's order, or
                 ' indexing s(7) throws.
                 Do While sr.Peek() >= 0
@@ -29,7 +29,7 @@ Public Class Time
                     s = ss.Split(",")
                     LogData1.LogTable.AddLogTableRow(s(0).ToString, s(1).ToString, s(2).ToString, s(3).ToString, s(4).ToString, s(5).ToString, s(6).ToString, s(7).ToString)
                 Loop
-                sr.Close()
+                End Using
             End If
 
         Else
@@ -46,6 +46,10 @@ Public Class Time
         '解答欄初期化
         解答欄.Text = ""
         メッセージ.Text = ""
+        ' Keys still lit by an earlier round go back to their colour.
+        For Each c As Control In Controls
+            If c IsNot メッセージ AndAlso c.BackColor = Color.White Then c.BackColor = Color.CornflowerBlue
+        Next
         'レベル設定に基づき、感覚を設定
         If 難易度.Text = "1" Then kankaku = 6
         ' Ticks per letter at 500 ms each: level 1 is 3 s, level 2 is 2 s, level 3 is 1 s and

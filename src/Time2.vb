@@ -19,7 +19,6 @@ Public Class Time2
         Dim strDivision As String = ","
         Dim ret As Boolean
         Dim lng As Long
-        Dim srad As System.IO.StreamReader
 
         '履歴テーブル
         Dim strLogs() As String
@@ -32,7 +31,7 @@ Public Class Time2
             If lng <> 0 Then
                 ' Encoding.Default is the system ANSI code page, the same one LogWrite writes
                 ' with.
-                srad = New System.IO.StreamReader(strxFile, System.Text.Encoding.Default)
+                Using srad As New System.IO.StreamReader(strxFile, System.Text.Encoding.Default)
 
                 Do While srad.Peek >= 0
                     '1行読む
@@ -52,17 +51,21 @@ Public Class Time2
                                        CStr(strLogs(7).ToString))
                 Loop
 
-                srad.Close()
+                End Using
             End If
         End If
     End Sub
 
     Private Sub btnStart_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnStart.Click
-        ' PassTime and the bar are reset so a restart runs the whole schedule again.
+        ' PassTime and the bar are reset so a restart runs the whole schedule again, and keys
+        ' still lit by an earlier round go back to their colour.
         PassTime = 0
         ProgressBar1.Value = 0
         解答欄.Text = ""
         メッセージ.Text = ""
+        For Each c As Control In Controls
+            If c IsNot メッセージ AndAlso c.BackColor = Color.White Then c.BackColor = Color.CornflowerBlue
+        Next
 
         ' Level 5 assigns no interval, so kankaku keeps its last value; the tick handler skips the
         ' guide at level 5 and never reads it.

@@ -7,22 +7,35 @@ Public Class GameTests
     Private ReadOnly Today As String = Date.Today.ToString("yyyy/MM/dd")
 
     ''' <summary>
-    ''' Plays a drill at level 2 as テスト: each answer gets the question shown and gives what is
-    ''' typed; the check's message is kept, and the pause runs to the next question. The session
-    ''' must then end at 60 s, not a second before.
+    ''' Plays a drill at level 2 as テスト: a check before Start judges nothing, and the first
+    ''' question times out with no timer running beneath the box. Each answer then gets the
+    ''' question shown and gives what is typed two seconds later; the check's message is kept, a
+    ''' second check in the pause counts nothing, and the pause lasts its ticks in full. The
+    ''' session must then end at 60 s, not a second before.
     ''' </summary>
-    Private Function Play(f As Form, ParamArray answers As Func(Of String, String)()) As List(Of String)
-        Dim said As New List(Of String), begun = Seconds
+    Private Function Play(f As Form, pause As Integer, ParamArray answers As Func(Of String, String)()) As List(Of String)
+        Dim said As New List(Of String), begun = Seconds, underBox As New List(Of Boolean)
         Ctl(f, "名前").Text = "テスト"
         DirectCast(Ctl(f, "難易度"), NumericUpDown).Value = 2
+        Click(f, "btnChk")
+        Assert.Equal("", Ctl(f, "メッセージ").Text)
         Click(f, "btnStart")
+        AtMessage = Sub() underBox.Add(Running(f))
+        Pass(f, 10)
+        Assert.Equal({"残念・・・時間切れです。"}, Messages)
+        Assert.Equal({False}, underBox)
         For Each answer In answers
             Ctl(f, "解答欄").Text = answer(Ctl(f, "問題欄").Text)
+            Pass(f, 2)
             Click(f, "btnChk")
             said.Add(Ctl(f, "メッセージ").Text)
+            Click(f, "btnChk")
+            Dim ticks = 0
             Do
                 Pass(f, 1)
+                ticks += 1
             Loop Until Ctl(f, "メッセージ").Text = ""
+            Assert.Equal(pause, ticks)
         Next
         Pass(f, 59 - (Seconds - begun))
         Assert.True(f.Visible, "ended before 60 s")
@@ -70,6 +83,15 @@ Public Class GameTests
     End Sub
 
     <Fact>
+    Public Sub IroLeftWithReturnShowsNoScore()
+        OnOpen(Of StopB.Iro)(Sub(f) f.btnStart.PerformClick())
+        OnOpen(Of StopB.IroQ)(Sub(q) q.btnReturn.PerformClick())
+        Start()
+        Press(Menu.btnIro)
+        Assert.Empty(Shown.OfType(Of StopB.GameOver)())
+    End Sub
+
+    <Fact>
     Public Sub IroInTrialWritesNoLog()
         PlayIro(full:=False)
         Assert.False(File.Exists(LogFile))
@@ -78,7 +100,7 @@ Public Class GameTests
     <Fact>
     Public Sub Suji2JudgesAndEndsAfter60Seconds()
         WriteData(LogFile, OldRow)
-        OnOpen(Of StopB.Suji2)(Sub(f) Assert.Equal({"正解です。", "不正解です。"}, Play(f, Function(q) q, Function(q) q & "1")))
+        OnOpen(Of StopB.Suji2)(Sub(f) Assert.Equal({"正解です。", "不正解です。"}, Play(f, 3, Function(q) q, Function(q) q & "1")))
         Start()
         Press(Menu.btnSuji2)
         AssertSession("アフターミー・数字", 1, "次回、がんばろう。")
@@ -88,7 +110,7 @@ Public Class GameTests
     Public Sub EijiTakesLowerCase()
         WriteData(LogFile, OldRow)
         OnOpen(Of StopB.Eiji)(Sub(f) Assert.Equal({"正解です。", "正解です。", "不正解です。"},
-                                                   Play(f, Function(q) q, Function(q) q.ToLower(), Function(q) "A")))
+                                                   Play(f, 2, Function(q) q, Function(q) q.ToLower(), Function(q) "A")))
         Start()
         Press(Menu.btnEiji)
         AssertSession("アフターミー・英字", 2, "次回、頑張ろう。")
@@ -97,7 +119,7 @@ Public Class GameTests
     <Fact>
     Public Sub KanaJudgesAndLogs()
         WriteData(LogFile, OldRow)
-        OnOpen(Of StopB.Kana)(Sub(f) Assert.Equal({"正解です。", "不正解です。"}, Play(f, Function(q) q, Function(q) "ア")))
+        OnOpen(Of StopB.Kana)(Sub(f) Assert.Equal({"正解です。", "不正解です。"}, Play(f, 2, Function(q) q, Function(q) "ア")))
         Start()
         Press(Menu.btnKana)
         AssertSession("アフターミー・かな", 1, "次回、頑張ろう。")
@@ -118,10 +140,16 @@ Public Class GameTests
                     f.AnsMax.Text = If(round = 1, sums.Max(), sums.Max() + 1).ToString()
                     f.btnChk.PerformClick()
                     Assert.Equal({"○", If(round = 1, "○", "Ｘ")}, {f.KekkaMin.Text, f.KekkaMax.Text})
+                    f.btnChk.PerformClick()
                     Pass(f, 2)
                 Next
                 Assert.Equal("3", f.CntTot.Text)
-                Pass(f, 56)
+                Dim underBox As New List(Of Boolean)
+                AtMessage = Sub() underBox.Add(f.Timer1.Enabled)
+                Pass(f, 11)
+                Assert.Equal({"時間切れです。次の問題に行きます。"}, Messages)
+                Assert.Equal({False}, underBox)
+                Pass(f, 45)
             End Sub)
         Start()
         Press(Menu.btnMinMax)
@@ -160,14 +188,18 @@ Public Class GameTests
         OnOpen(Of StopB.KeyMenu)(Sub(k) k.btnKey.PerformClick())
         OnOpen(Of StopB.Key)(
             Sub(f)
+                Dim underBox As New List(Of Boolean)
                 f.名前.Text = "テスト"
                 f.難易度.Value = 2
+                f.btnChk.PerformClick()
+                Assert.Equal("", f.メッセージ.Text)
                 f.btnStart.PerformClick()
                 Dim m = Regex.Match(f.問題欄.Text, "^[左右](人差し|中|薬|小)指で、　([A-Z])　　を押す。$")
                 Assert.True(m.Success, f.問題欄.Text)
                 f.解答欄.Text = m.Groups(2).Value.ToLower()
                 f.btnChk.PerformClick()
                 Assert.Equal("正解です。", f.メッセージ.Text)
+                f.btnChk.PerformClick()
                 Pass(f, 2)
                 ' The time taken and the level's 6 s count from when the question appears.
                 f.解答欄.Text = Regex.Match(f.問題欄.Text, "　([A-Z])　").Groups(1).Value
@@ -179,8 +211,10 @@ Public Class GameTests
                 Assert.Equal("不正解です。", f.メッセージ.Text)
                 Pass(f, 8)
                 Assert.Empty(Messages)
+                AtMessage = Sub() underBox.Add(Running(f))
                 Pass(f, 1)
                 Assert.Equal({"残念・・・時間切れです。"}, Messages)
+                Assert.Equal({False}, underBox)
                 Pass(f, 46)
                 Assert.True(f.Visible)
                 Pass(f, 1)
@@ -194,7 +228,7 @@ Public Class GameTests
     Public Sub Suji1JudgesSumsAndLogs()
         WriteData(LogFile, OldRow)
         OnOpen(Of StopB.Suji1)(Sub(f) Assert.Equal({"正解です。", "不正解です。", "不正解です。"},
-                                                    Play(f, AddressOf Solve, Function(q) (Solve(q) + 1).ToString(), Function(q) "abc")))
+                                                    Play(f, 3, AddressOf Solve, Function(q) (Solve(q) + 1).ToString(), Function(q) "abc")))
         Start()
         Press(Menu.btnSuji1)
         AssertSession("簡単な計算ゲーム", 1, "次回、がんばろう。")
@@ -238,7 +272,7 @@ Public Class GameTests
         WriteData(LogFile, OldRow)
         OnOpen(Of StopB.Kioku)(
             Sub(f)
-                Assert.Equal({"正解です。", "不正解です。"}, Play(f, Function(q)
+                Assert.Equal({"正解です。", "不正解です。"}, Play(f, 3, Function(q)
                                                                     Assert.Matches("^\d{4}$", q)
                                                                     Pass(f, 2)
                                                                     Assert.Equal(q, f.問題欄.Text)

@@ -25,6 +25,8 @@ Public MustInherit Class UiTest
 
     ''' <summary>Texts of the message boxes shown, in order.</summary>
     Protected ReadOnly Messages As New List(Of String)
+    ''' <summary>Called while each message box is still open, as a time-out box is.</summary>
+    Protected AtMessage As Action
     ''' <summary>Every modal form met, in order.</summary>
     Protected ReadOnly Shown As New List(Of Form)
     Protected Menu As StopB.menu
@@ -67,6 +69,12 @@ Public MustInherit Class UiTest
     ''' <summary>A form's control by its name, for the steps that several forms share.</summary>
     Protected Shared Function Ctl(f As Form, name As String) As Control
         Return f.Controls.Find(name, True).Single()
+    End Function
+
+    ''' <summary>Whether any of a form's timers runs.</summary>
+    Protected Shared Function Running(f As Form) As Boolean
+        Return f.GetType().GetFields(BindingFlags.NonPublic Or BindingFlags.Instance).Where(Function(x) x.FieldType Is GetType(Timer)).
+            Any(Function(x) DirectCast(x.GetValue(f), Timer).Enabled)
     End Function
 
     Protected Shared Sub Click(f As Form, name As String)
@@ -136,6 +144,7 @@ Public MustInherit Class UiTest
             Dim text = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
             If text IsNot Nothing Then
                 Messages.Add(CStr(text.GetValue(f)))
+                If AtMessage IsNot Nothing Then AtMessage()
                 f.Close()
                 Continue For
             End If
