@@ -38,7 +38,7 @@ Public Class Record
             If FileSize <> 0 Then
                 ' Encoding.Default is the system ANSI code page and must match the encoding
                 ' RecordWrite uses.
-                Dim sr As New System.IO.StreamReader(FullPath, System.Text.Encoding.Default)
+                Using sr As New System.IO.StreamReader(FullPath, System.Text.Encoding.Default)
                 Dim stBuffer As String
                 Dim ArrayData() As String
 
@@ -49,15 +49,15 @@ Public Class Record
                     '1行読み込む
                     stBuffer = sr.ReadLine()
                     ' Each line must have at least nine comma-separated fields, or ArrayData(8)
-                    ' throws. RecordWrite joins fields with bare commas, so a comma typed inside a
-                    ' field becomes an extra column here.
+                    ' throws. RecordWrite writes a comma typed inside a field full-width, so it
+                    ' does not become an extra column here.
                     ArrayData = stBuffer.Split(Split)
 
                     Me.RecordDataSet.RecordTable.AddRecordTableRow(ArrayData(0).ToString, ArrayData(1).ToString, ArrayData(2).ToString, ArrayData(3).ToString, ArrayData(4).ToString, ArrayData(5).ToString, ArrayData(6).ToString, ArrayData(7).ToString, ArrayData(8).ToString)
                     ' This compares dates as strings, which only orders them correctly in
-                    ' zero-padded yyyy/MM/dd form, matching the first ten characters of today's
-                    ' text. SIndex counts the rows dated before today.
-                    If ArrayData(0).ToString < Date.Today.ToString.Substring(0, 10) Then
+                    ' zero-padded yyyy/MM/dd form, the form today's date is taken in. SIndex
+                    ' counts the rows dated before today.
+                    If ArrayData(0).ToString < Date.Today.ToString("yyyy/MM/dd") Then
 
                         SIndex = SIndex + 1
 
@@ -92,7 +92,7 @@ Public Class Record
 
 
                 'StreamReaderの後始末
-                sr.Close()
+                End Using
 
 
             End If
@@ -185,6 +185,8 @@ Public Class Record
 
             If FileSize > System.Text.Encoding.Default.GetPreamble().Length Then
 
+                ' The new-entry row holds no record to edit.
+                If Me.RecordDgv.CurrentRow.IsNewRow Then Exit Sub
                 ' An edit changes only the grid. The file is rewritten later, by the Return or
                 ' Output buttons.
                 I2 = Me.RecordDgv.CurrentRow.Index
@@ -249,6 +251,8 @@ Public Class Record
             FileSize = My.Computer.FileSystem.GetFileInfo(FullPath).Length
 
             If FileSize > System.Text.Encoding.Default.GetPreamble().Length Then
+                ' The new-entry row holds no record to delete.
+                If Me.RecordDgv.CurrentRow.IsNewRow Then Exit Sub
                 ' A delete, unlike an edit, rewrites the file at once.
                 RowIndex = Me.RecordDgv.CurrentRow.Index
                 ' The row goes through the binding source, with the new-row placeholder off so
@@ -439,9 +443,10 @@ Public Class Record
 
         RowCount = RecordDgv.RowCount
 
-        ' The empty new-entry row is excluded.
+        ' The empty new-entry row is excluded. A comma typed into a cell is written full-width,
+        ' so that it cannot split the line.
         For i = 0 To RowCount - 2
-            Data = RecordDgv.Rows(i).Cells(0).Value.ToString & "," & RecordDgv.Rows(i).Cells(1).Value.ToString & "," & RecordDgv.Rows(i).Cells(2).Value.ToString & "," & RecordDgv.Rows(i).Cells(3).Value.ToString & "," & RecordDgv.Rows(i).Cells(4).Value.ToString & "," & RecordDgv.Rows(i).Cells(5).Value.ToString & "," & RecordDgv.Rows(i).Cells(6).Value.ToString & "," & RecordDgv.Rows(i).Cells(7).Value.ToString & "," & RecordDgv.Rows(i).Cells(8).Value.ToString
+            Data = RecordDgv.Rows(i).Cells(0).Value.ToString.Replace(",", "，") & "," & RecordDgv.Rows(i).Cells(1).Value.ToString.Replace(",", "，") & "," & RecordDgv.Rows(i).Cells(2).Value.ToString.Replace(",", "，") & "," & RecordDgv.Rows(i).Cells(3).Value.ToString.Replace(",", "，") & "," & RecordDgv.Rows(i).Cells(4).Value.ToString.Replace(",", "，") & "," & RecordDgv.Rows(i).Cells(5).Value.ToString.Replace(",", "，") & "," & RecordDgv.Rows(i).Cells(6).Value.ToString.Replace(",", "，") & "," & RecordDgv.Rows(i).Cells(7).Value.ToString.Replace(",", "，") & "," & RecordDgv.Rows(i).Cells(8).Value.ToString.Replace(",", "，")
             'ファイルに書き込む
             sw.WriteLine(Data)
         Next
@@ -459,6 +464,7 @@ Public Class Record
         Dim RowCount As Integer
         Dim i As Integer
         Dim RowCountSel As Integer
+        Dim Weight, Standard As Decimal
 
         RowCount = RecordDgv.RowCount
 
@@ -477,9 +483,9 @@ Public Class Record
 
         For i = 0 To RowCountSel - 2
             ' Weight (column 5) is compared with standard weight (column 6), and a higher weight
-            ' is marked yellow. Both cells must parse as numbers in the current culture, or
-            ' Decimal.Parse throws. Only this search does the marking.
-            If Decimal.Parse(RecordDgvSel.Rows(i).Cells(5).Value.ToString) > Decimal.Parse(RecordDgvSel.Rows(i).Cells(6).Value.ToString) Then
+            ' is marked yellow. A row whose two cells are not both numbers, such as an empty
+            ' weight, is not marked. Only this search does the marking.
+            If Decimal.TryParse(RecordDgvSel.Rows(i).Cells(5).Value.ToString, Weight) AndAlso Decimal.TryParse(RecordDgvSel.Rows(i).Cells(6).Value.ToString, Standard) AndAlso Weight > Standard Then
                 RecordDgvSel.Rows(i).Cells(5).Style.BackColor = Color.Yellow
 
             End If
@@ -549,14 +555,14 @@ Public Class Record
         Dim i As Integer
 
         FullPath = "C:\StopB\SelectMyself.txt"
-        ' Passing False overwrites the export file. Fields are joined with bare commas, the same
-        ' as in Record.txt.
+        ' Passing False overwrites the export file. Fields are joined with commas, and a comma
+        ' inside a field is written full-width, the same as in Record.txt.
         Dim sw As New System.IO.StreamWriter(FullPath, False, System.Text.Encoding.Default)
 
         RowCount = RecordDgvSel.RowCount
 
         For i = 0 To RowCount - 2
-            Data = RecordDgvSel.Rows(i).Cells(0).Value.ToString & "," & RecordDgvSel.Rows(i).Cells(1).Value.ToString & "," & RecordDgvSel.Rows(i).Cells(2).Value.ToString & "," & RecordDgvSel.Rows(i).Cells(3).Value.ToString & "," & RecordDgvSel.Rows(i).Cells(4).Value.ToString & "," & RecordDgvSel.Rows(i).Cells(5).Value.ToString & "," & RecordDgvSel.Rows(i).Cells(6).Value.ToString & "," & RecordDgvSel.Rows(i).Cells(7).Value.ToString & "," & RecordDgvSel.Rows(i).Cells(8).Value.ToString
+            Data = RecordDgvSel.Rows(i).Cells(0).Value.ToString.Replace(",", "，") & "," & RecordDgvSel.Rows(i).Cells(1).Value.ToString.Replace(",", "，") & "," & RecordDgvSel.Rows(i).Cells(2).Value.ToString.Replace(",", "，") & "," & RecordDgvSel.Rows(i).Cells(3).Value.ToString.Replace(",", "，") & "," & RecordDgvSel.Rows(i).Cells(4).Value.ToString.Replace(",", "，") & "," & RecordDgvSel.Rows(i).Cells(5).Value.ToString.Replace(",", "，") & "," & RecordDgvSel.Rows(i).Cells(6).Value.ToString.Replace(",", "，") & "," & RecordDgvSel.Rows(i).Cells(7).Value.ToString.Replace(",", "，") & "," & RecordDgvSel.Rows(i).Cells(8).Value.ToString.Replace(",", "，")
             'ファイルに書き込む
             sw.WriteLine(Data)
 

@@ -6,7 +6,7 @@ Public Class RecordUp
 #Region "初期設定"
 
     ''' <summary>
-    ''' The substrings assume the current culture prints the date as yyyy/MM/dd.
+    ''' Today's date is taken as yyyy/MM/dd, whatever the culture, and cut into its parts.
     ''' </summary>
     Public Sub New()
         MyBase.New()
@@ -14,9 +14,9 @@ Public Class RecordUp
         'この呼び出しは Windows フォーム デザイナで必要です。
         InitializeComponent()
 
-        年.Text = System.DateTime.Today.ToString.Substring(0, 4)
-        月.Text = System.DateTime.Today.ToString.Substring(5, 2)
-        日.Text = System.DateTime.Today.ToString.Substring(8, 2)
+        年.Text = System.DateTime.Today.ToString("yyyy/MM/dd").Substring(0, 4)
+        月.Text = System.DateTime.Today.ToString("yyyy/MM/dd").Substring(5, 2)
+        日.Text = System.DateTime.Today.ToString("yyyy/MM/dd").Substring(8, 2)
 
 
     End Sub
@@ -73,9 +73,9 @@ Public Class RecordUp
     Private Sub LinkLabel1_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles 添付ファイルLink.LinkClicked
         Try
 
-            ' This opens the path stored in the link when the form was built; a file picked later
-            ' with btnRefer only changes the text box.
-            Process.Start(添付ファイルLink.Links(0).LinkData.ToString)
+            ' This opens the path in the text box, so a file picked with btnRefer or typed in is the
+            ' one opened.
+            Process.Start(添付ファイル.Text)
 
         Catch ex As Exception
             MessageBox.Show(ex.Message, "ファイルが有りません", MessageBoxButtons.OK, MessageBoxIcon.Stop)

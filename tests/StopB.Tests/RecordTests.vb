@@ -36,7 +36,9 @@ Public Class RecordTests
                 f.btnRecordUp.PerformClick()
                 Assert.Equal("2024/12/31,旅行,露天風呂,メモ,170,65,63.58,121/079,", Listed(f.RecordDgv)(0))
 
-                Dim all = Listed(f.RecordDgv)
+                ' A comma typed into a cell is saved full-width, so the row keeps its fields.
+                f.RecordDgv.Rows(0).Cells(3).Value = "メモ,追記"
+                Dim all = Listed(f.RecordDgv).Select(Function(r) r.Replace("メモ,追記", "メモ，追記")).ToArray()
                 f.RecordDgv.CurrentCell = f.RecordDgv.Rows(all.Length - 1).Cells(0)
                 f.btnRecordDel.PerformClick()
                 Assert.Equal(all.Take(all.Length - 1), ReadData(RecordFile))
@@ -49,6 +51,20 @@ Public Class RecordTests
             End Sub)
         Start()
         Press(Menu.btnRecord)
+    End Sub
+
+    <Fact>
+    Public Sub NewEntryRowHasNothingToEditOrDelete()
+        WriteData(RecordFile, Rows)
+        OnOpen(Of StopB.Record)(Sub(f)
+                                    f.RecordDgv.CurrentCell = f.RecordDgv.Rows(f.RecordDgv.RowCount - 1).Cells(0)
+                                    f.btnRecordUp.PerformClick()
+                                    f.btnRecordDel.PerformClick()
+                                End Sub)
+        Start()
+        Press(Menu.btnRecord)
+        Assert.Equal(Rows, ReadData(RecordFile))
+        Assert.Empty(Shown.OfType(Of StopB.RecordUp)())
     End Sub
 
     <Fact>
@@ -80,7 +96,7 @@ Public Class RecordTests
 
     <Fact>
     Public Sub FiltersFindTheirRowsAndExportThem()
-        WriteData(RecordFile, Rows)
+        WriteData(RecordFile, Rows.Concat({"2026/02/01,出来事,散歩,公園,,,,,"}).ToArray())
         Dim found As New List(Of String())
         OnOpen(Of StopB.Record)(
             Sub(f)
@@ -92,8 +108,8 @@ Public Class RecordTests
                 f.btnOut.PerformClick()
                 f.抽出区分.Text = ""
                 f.btnSel.PerformClick()
-                Assert.Equal({Color.Yellow, Color.Empty, Color.Yellow, Color.Empty},
-                             Enumerable.Range(0, 4).Select(Function(i) f.RecordDgvSel.Rows(i).Cells(5).Style.BackColor))
+                Assert.Equal({Color.Yellow, Color.Empty, Color.Yellow, Color.Empty, Color.Empty},
+                             Enumerable.Range(0, 5).Select(Function(i) f.RecordDgvSel.Rows(i).Cells(5).Style.BackColor))
             End Sub)
         Start()
         Press(Menu.btnRecord)
@@ -122,6 +138,17 @@ Public Class RecordTests
                 u.記録内容.Text = "a,b"
                 LeaveField(u.記録内容)
                 Assert.Equal({"12", "31", "63.58", "　"}, {u.月.Text, u.日.Text, u.標準体重.Text, u.記録内容.Text})
+                ' The link opens the file named in the box, here a script that leaves a mark.
+                File.WriteAllText("open.sh", "#!/bin/sh" & vbLf & "touch opened" & vbLf)
+                Diagnostics.Process.Start("chmod", "+x open.sh").WaitForExit()
+                u.添付ファイル.Text = Path.GetFullPath("open.sh")
+                GetType(LinkLabel).GetMethod("OnLinkClicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).
+                    Invoke(u.添付ファイルLink, {New LinkLabelLinkClickedEventArgs(u.添付ファイルLink.Links(0))})
+                For i = 1 To 50
+                    If File.Exists("opened") Then Exit For
+                    Threading.Thread.Sleep(100)
+                Next
+                Assert.True(File.Exists("opened"))
                 u.btnCancel.PerformClick()
             End Sub)
         OnOpen(Of StopB.Record)(Sub(f) f.btnRecordNew.PerformClick())
