@@ -21,7 +21,7 @@ Public Class Log
             If iFileLen <> 0 Then
                 ' Encoding.Default is the system ANSI code page. Every read and write of these
                 ' files uses it, so they must all stay on the same encoding.
-                Dim sr As New System.IO.StreamReader(fileLogName, _
+                Using sr As New System.IO.StreamReader(fileLogName, _
                                                     System.Text.Encoding.Default)
                 Dim line As String
                 Dim lines() As String
@@ -52,7 +52,7 @@ Public Class Log
                 ' Sorts as text on the hidden SortKey column (index 7). The delete save writes
                 ' rows back in grid order, and the best grouping walks the grid in that order.
                 Me.LogTableDgv.Sort(LogTableDgv.Columns(7), System.ComponentModel.ListSortDirection.Ascending)
-                sr.Close()
+                End Using
             End If
         End If
 
@@ -152,6 +152,9 @@ Public Class Log
         Dim cnt As Integer
         Dim objFrmBest As LogBest
 
+        ' The groups are taken from the grid in SortKey order, whatever column the list was
+        ' last sorted on.
+        Me.LogTableDgv.Sort(LogTableDgv.Columns(7), System.ComponentModel.ListSortDirection.Ascending)
         cnt = LogTableDgv.RowCount
 
         Dim fileBestName As String
@@ -202,7 +205,7 @@ Public Class Log
         If bExFlg = True Then
             iFileLen = My.Computer.FileSystem.GetFileInfo(fileBestName).Length
             If iFileLen > System.Text.Encoding.Default.GetPreamble().Length Then
-                Dim sr As New System.IO.StreamReader(fileBestName, _
+                Using sr As New System.IO.StreamReader(fileBestName, _
                                                     System.Text.Encoding.Default)
 
                 LogData.LogTableBest.Clear()
@@ -285,7 +288,7 @@ Public Class Log
                                        best(4).ToString)
 
 
-                sr.Close()
+                End Using
 
                 '-------------------------------------
                 'ログベストファイルの保存
@@ -337,6 +340,8 @@ Public Class Log
                 '-----------------------------
                 '１件削除する
                 '-------------------------------
+                ' Without a current row, or on the new-entry row, there is no record to delete.
+                If LogTableDgv.CurrentRow() Is Nothing OrElse LogTableDgv.CurrentRow().IsNewRow Then Exit Sub
                 Dim delrow As Integer = LogTableDgv.CurrentRow().Index
                 ' Removing the row through the binding source deletes it from LogTable. The file
                 ' is then rewritten from the grid in its current sort order, so the file and the

@@ -19,9 +19,8 @@ Public Class LogBest
 
             ' An empty file is skipped, so no rows are added and no sort runs.
             If iLogBest <> 0 Then
-                Dim srlogBest As System.IO.StreamReader
                 ' Encoding.Default reads the file in the system's ANSI code page.
-                srlogBest = New System.IO.StreamReader(bestfilePath, System.Text.Encoding.Default)
+                Using srlogBest As New System.IO.StreamReader(bestfilePath, System.Text.Encoding.Default)
 
                 ' The grid is unbound while the rows go in and bound again before the sort.
                 LogTableBestDgv.DataSource = Nothing
@@ -37,7 +36,7 @@ Public Class LogBest
                 End While
                 LogTableBestDgv.DataSource = LogTableBestBindingSource
                 LogTableBestDgv.Sort(LogTableBestDgv.Columns(0), ListSortDirection.Ascending)
-                srlogBest.Close()
+                End Using
             End If
         End If
 

@@ -349,7 +349,7 @@ Public Class menu
             ' An empty file is left untouched and nothing is rewritten.
             If ChkFileSize = 0 Then
             Else
-                Dim SR As New System.IO.StreamReader(FileName, System.Text.Encoding.Default)
+                Using SR As New System.IO.StreamReader(FileName, System.Text.Encoding.Default)
 
                 Do While SR.Peek >= 0
                     ReadData = SR.ReadLine
@@ -362,14 +362,14 @@ Public Class menu
                         .AddLogTableRow(SplitData(0).ToString(), SplitData(1).ToString(), SplitData(2).ToString(), SplitData(3).ToString(), SplitData(4).ToString(), SplitData(5).ToString(), SplitData(6).ToString(), SplitData(7).ToString())
                     End With
                 Loop
-                SR.Close()
+                End Using
 
                 '書き込み
                 Dim SW As New System.IO.StreamWriter(FileName, False, System.Text.Encoding.Default)
 
                 ' The cutoff is 180 days before today, taken as text so it can be compared with
                 ' the stored date strings.
-                NowDate = Date.Today.AddDays(-180).ToString
+                NowDate = Date.Today.AddDays(-180).ToString("yyyy/MM/dd")
                 For Each r As LogData.LogTableRow In LogData1.LogTable
                     PlusV = r.名前.ToString() & "," & r.区分１.ToString() & "," & r.区分２.ToString() & "," & r.日付.ToString() & "," & r.時間.ToString() & "," & r.得点.ToString() & "," & r.備考.ToString() & "," & r.SortKey.ToString()
                     ' Text comparison on the first 10 characters. It orders by date only when both

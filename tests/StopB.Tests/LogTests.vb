@@ -39,6 +39,8 @@ Public Class LogTests
                 Assert.Equal(all.Where(Function(r) r.Contains(",2026/12/")), Filter(f, f.btnSelDate, "2026/12"))
                 Assert.Equal(all, Filter(f, f.btnSelName, ""))
 
+                ' The list sorted on 日付, as a click on its header does, gives the same best scores.
+                f.LogTableDgv.Sort(f.LogTableDgv.Columns(3), ComponentModel.ListSortDirection.Descending)
                 f.btnBest.PerformClick()
 
                 Dim gone = all.Last()
@@ -54,6 +56,18 @@ Public Class LogTests
         Assert.Equal(lines.OrderBy(Function(r) r), ReadData("C:\StopB\LogBest.txt").OrderBy(Function(r) r))
         Assert.Equal(lines.OrderBy(Function(r) r), best.OrderBy(Function(r) r))
         Assert.Equal(lines.Where(Function(r) r.StartsWith("花子")).OrderBy(Function(r) r), bestHanako.OrderBy(Function(r) r))
+    End Sub
+
+    <Fact>
+    Public Sub NewEntryRowHasNothingToDelete()
+        WriteData(LogFile, Rows)
+        OnOpen(Of StopB.Log)(Sub(f)
+                                 f.LogTableDgv.CurrentCell = f.LogTableDgv.Rows(f.LogTableDgv.RowCount - 1).Cells(0)
+                                 f.btnDel.PerformClick()
+                             End Sub)
+        Start()
+        Press(Menu.btnLog)
+        Assert.Equal(Rows, ReadData(LogFile))
     End Sub
 
     <Fact>
