@@ -30,7 +30,7 @@ Public Class Asset
             ' An empty file adds no total rows, so later total updates find nothing to change.
             If lngJigyo <> 0 Then
                 iro = 0
-                Dim sr As New StreamReader(filename, _
+                Using sr As New StreamReader(filename, _
                   System.Text.Encoding.Default)
 
                 ' The grid is unbound while the rows go in and bound again before the sort.
@@ -53,9 +53,9 @@ Public Class Asset
                         SumFusai = SumFusai + Integer.Parse(JigyoStrRtn(2).ToString)
                     End If
                     ' This compares the dates as text, so it only orders correctly when both sides
-                    ' use the same zero-padded year/month/day layout. Row ends up as the number of
-                    ' entries dated before today.
-                    If JigyoStrRtn(0).ToString < DateTime.Today.ToString.Substring(0, 10) Then
+                    ' use the same zero-padded year/month/day layout, the one today's date is taken
+                    ' in. Row ends up as the number of entries dated before today.
+                    If JigyoStrRtn(0).ToString < DateTime.Today.ToString("yyyy/MM/dd") Then
                         Row = Row + 1
                     End If
                 Loop
@@ -79,7 +79,7 @@ Public Class Asset
                 AssetTableDgv.Rows(iro).DefaultCellStyle.BackColor = Color.LightGreen
                 iro = iro + 1
                 AssetTableDgv.Rows(iro).DefaultCellStyle.BackColor = Color.LightCoral
-                sr.Close()
+                End Using
 
             End If
 
@@ -156,6 +156,8 @@ Public Class Asset
             ' edit. The grid itself is not checked.
             If lngJigyo > System.Text.Encoding.Default.GetPreamble().Length Then
 
+                ' The new-entry row holds no record to edit.
+                If AssetTableDgv.CurrentRow.IsNewRow Then Exit Sub
                 ' CurrentRow must be set, or this throws. Cell values are written back through the
                 ' binding into AssetTable.
                 iRow = AssetTableDgv.CurrentRow.Index
@@ -211,6 +213,8 @@ Public Class Asset
             lngJigyo = My.Computer.FileSystem.GetFileInfo(filename).Length
             If lngJigyo > System.Text.Encoding.Default.GetPreamble().Length Then
 
+                ' The new-entry row holds no record to delete.
+                If AssetTableDgv.CurrentRow.IsNewRow Then Exit Sub
                 iRow = AssetTableDgv.CurrentRow.Index
                 ' Removing the row through the binding source removes the table row, with the
                 ' new-row placeholder off so that the current cell does not move onto it when the
@@ -278,9 +282,9 @@ Public Class Asset
         For Each rowAssetTable In Me.AssetData.AssetTable
 
 
-            ' Fields are joined with bare commas and no quoting, which matches the plain Split
-            ' used on load.
-            KekkaStr = rowAssetTable.年月日 + "," + rowAssetTable.資産区分 + "," + rowAssetTable.資産価値.ToString + "," + rowAssetTable.単位 + "," + rowAssetTable.資産内容 + "," + rowAssetTable.備考
+            ' Fields are joined with commas and no quoting, which matches the plain Split used on
+            ' load, so a comma typed into a field is written full-width.
+            KekkaStr = rowAssetTable.年月日.Replace(",", "，") + "," + rowAssetTable.資産区分.Replace(",", "，") + "," + rowAssetTable.資産価値.ToString.Replace(",", "，") + "," + rowAssetTable.単位.Replace(",", "，") + "," + rowAssetTable.資産内容.Replace(",", "，") + "," + rowAssetTable.備考.Replace(",", "，")
             If rowAssetTable.資産区分 = "預貯金合計" Or rowAssetTable.資産区分 = "負債合計" Then
             Else
                 sw.WriteLine(KekkaStr)

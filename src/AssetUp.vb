@@ -8,10 +8,10 @@ Public Class AssetUp
         ' この呼び出しは、Windows フォーム デザイナで必要です。
         InitializeComponent()
         ' InitializeComponent() 呼び出しの後で初期化を追加します。
-        Me.年.Text = Date.Today.ToString.Substring(0, 4)
-        ' The positions assume the current culture prints the date as yyyy/MM/dd.
-        Me.月.Text = Date.Today.ToString.Substring(5, 2)
-        Me.日.Text = Date.Today.ToString.Substring(8, 2)
+        Me.年.Text = Date.Today.ToString("yyyy/MM/dd").Substring(0, 4)
+        ' Today's date is taken as yyyy/MM/dd, whatever the culture, and cut into its parts.
+        Me.月.Text = Date.Today.ToString("yyyy/MM/dd").Substring(5, 2)
+        Me.日.Text = Date.Today.ToString("yyyy/MM/dd").Substring(8, 2)
     End Sub
 
     '更新処理用コンストラクタ（フィールドにデータベースから取得した値を表示する

@@ -58,6 +58,9 @@ Public Class AssetTests
                 Assert.Equal(kept.OrderBy(Function(r) r), ReadData(AssetFile).OrderBy(Function(r) r))
                 Assert.Equal({"9999/12/31,預貯金合計,1000300,円,　,　", "9999/12/31,負債合計,200000,円,　,　"}, Totals(f))
 
+                ' A comma typed into a cell is saved full-width, so the row keeps its fields.
+                f.AssetTableDgv.Rows(0).Cells(5).Value = "庭,車庫"
+                kept = kept.Select(Function(r) r.Replace(",自宅と庭,　", ",自宅と庭,庭，車庫")).ToArray()
                 File.Delete(AssetFile)
                 f.btnOutput.PerformClick()
                 Assert.Equal(kept.OrderBy(Function(r) r), ReadData(AssetFile).OrderBy(Function(r) r))
@@ -67,6 +70,20 @@ Public Class AssetTests
             End Sub)
         Start()
         Press(Menu.btnAsset)
+    End Sub
+
+    <Fact>
+    Public Sub NewEntryRowHasNothingToEditOrDelete()
+        WriteData(AssetFile, Rows)
+        OnOpen(Of StopB.Asset)(Sub(f)
+                                   f.AssetTableDgv.CurrentCell = f.AssetTableDgv.Rows(f.AssetTableDgv.RowCount - 1).Cells(0)
+                                   f.btnAssetUp.PerformClick()
+                                   f.btnAssetDel.PerformClick()
+                               End Sub)
+        Start()
+        Press(Menu.btnAsset)
+        Assert.Equal(Rows, ReadData(AssetFile))
+        Assert.Empty(Shown.OfType(Of StopB.AssetUp)())
     End Sub
 
     <Fact>
