@@ -223,6 +223,12 @@ Public Class Record
                     Me.RecordDgv.Rows(I2).Cells(7).Value = RecordPop.血圧.Text
                     Me.RecordDgv.Rows(I2).Cells(8).Value = RecordPop.添付ファイル.Text
                     Me.RecordDgv.Sort(RecordDgv.Columns(0), System.ComponentModel.ListSortDirection.Ascending)
+                    ' The sort rebuilds the rows, so the odd years are shaded again.
+                    For i As Integer = 0 To RecordDgv.RowCount - 2
+                        If RecordDgv.Rows(i).Cells(0).Value.ToString.Substring(3, 1) = "1" Or RecordDgv.Rows(i).Cells(0).Value.ToString.Substring(3, 1) = "3" Or RecordDgv.Rows(i).Cells(0).Value.ToString.Substring(3, 1) = "5" Or RecordDgv.Rows(i).Cells(0).Value.ToString.Substring(3, 1) = "7" Or RecordDgv.Rows(i).Cells(0).Value.ToString.Substring(3, 1) = "9" Then
+                            RecordDgv.Rows(i).DefaultCellStyle.BackColor = Color.LightBlue
+                        End If
+                    Next
 
                 End If
                 RecordPop.Dispose()
