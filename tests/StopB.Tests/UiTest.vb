@@ -73,8 +73,12 @@ Public MustInherit Class UiTest
 
     ''' <summary>Whether any of a form's timers runs.</summary>
     Protected Shared Function Running(f As Form) As Boolean
-        Return f.GetType().GetFields(BindingFlags.NonPublic Or BindingFlags.Instance).Where(Function(x) x.FieldType Is GetType(Timer)).
-            Any(Function(x) DirectCast(x.GetValue(f), Timer).Enabled)
+        Return TimerFields(f).Any(Function(x) DirectCast(x.GetValue(f), Timer).Enabled)
+    End Function
+
+    ''' <summary>The fields that hold a form's timers.</summary>
+    Private Shared Function TimerFields(f As Form) As IEnumerable(Of FieldInfo)
+        Return f.GetType().GetFields(BindingFlags.NonPublic Or BindingFlags.Instance).Where(Function(x) x.FieldType Is GetType(Timer))
     End Function
 
     Protected Shared Sub Click(f As Form, name As String)
@@ -128,7 +132,7 @@ Public MustInherit Class UiTest
     ''' <summary>Notes each timer's Interval and sets it far off, so that no real tick comes.</summary>
     Private Sub Hold(f As Form)
         Const Hidden = BindingFlags.NonPublic Or BindingFlags.Instance
-        For Each fi In f.GetType().GetFields(Hidden).Where(Function(x) x.FieldType Is GetType(Timer))
+        For Each fi In TimerFields(f)
             Dim t = DirectCast(fi.GetValue(f), Timer)
             If t Is Nothing OrElse Timers.ContainsKey(t) Then Continue For
             Timers(t) = New Held With {.Form = f, .Every = t.Interval, .Due = t.Interval,
