@@ -6,23 +6,23 @@ Public Class Kana
     Private OkCnt As Integer = 0        '正解数
     Private i As Integer
     Private j As Integer
-    Private WkEiji() As String = {"あ", "い", "う", "え", "お", "か", "き", "く", "け", "こ", _
+    Private WkKana() As String = {"あ", "い", "う", "え", "お", "か", "き", "く", "け", "こ", _
                                   "さ", "し", "す", "せ", "そ", "た", "ち", "つ", "て", "と", _
                                   "な", "に", "ぬ", "ね", "の", "は", "ひ", "ふ", "へ", "ほ", _
                                   "ま", "み", "む", "め", "も", "や", "ゆ", "よ", "ら", "り", _
                                   "る", "れ", "ろ", "わ", "を", "ん"}
 
-    Private Sub Eiji_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Kana_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Timer1.Interval = 1000
         Timer2.Interval = 1000
         'ログの出力
         Dim wkFileName As String = "C:\StopB\Log.txt"
-        Dim WkSports As String() = Nothing
+        Dim WkItems As String() = Nothing
         Dim WkReadLine As String = Nothing
-        Dim WkRecData As String = ","
+        Dim WkSeparator As String = ","
 
-        Dim a As Boolean = My.Computer.FileSystem.FileExists(wkFileName)
+        Dim WkExists As Boolean = My.Computer.FileSystem.FileExists(wkFileName)
 
         ProgressBar1.Minimum = 0        'プログレスバーの最小値設定
         ProgressBar1.Maximum = 60        'プログレスバーの最大値設定
@@ -32,21 +32,21 @@ Public Class Kana
 
         メッセージ.Text = ""
         所要時間.Text = ""
-        If a = True Then  '存在する時
-            Dim b As Long = My.Computer.FileSystem.GetFileInfo(wkFileName).Length
+        If WkExists = True Then  '存在する時
+            Dim WkSize As Long = My.Computer.FileSystem.GetFileInfo(wkFileName).Length
 
-            If b = 0 Then
+            If WkSize = 0 Then
                 '処理なし
             Else
                 Using sr As New System.IO.StreamReader(wkFileName, System.Text.Encoding.Default)
                 Do While sr.Peek() >= 0
                     WkReadLine = sr.ReadLine
 
-                    WkSports = WkReadLine.Split(WkRecData)
+                    WkItems = WkReadLine.Split(WkSeparator)
 
                     ' Each line needs at least eight comma-separated fields, in the same column
                     ' order that LogWrite writes.
-                    Me.LogData1.LogTable.AddLogTableRow(WkSports(0).ToString(), WkSports(1).ToString(), WkSports(2).ToString(), WkSports(3).ToString(), WkSports(4).ToString(), WkSports(5).ToString(), WkSports(6).ToString(), WkSports(7).ToString())
+                    Me.LogData1.LogTable.AddLogTableRow(WkItems(0).ToString(), WkItems(1).ToString(), WkItems(2).ToString(), WkItems(3).ToString(), WkItems(4).ToString(), WkItems(5).ToString(), WkItems(6).ToString(), WkItems(7).ToString())
                 Loop
                 End Using
 
@@ -80,11 +80,11 @@ Public Class Kana
         解答欄.Text = ""
         問題欄.Text = ""
 
-        ' rnd.Next(0, 46) returns 0 to 45, one value per entry of WkEiji. Change 46 if the table
+        ' rnd.Next(0, 46) returns 0 to 45, one value per entry of WkKana. Change 46 if the table
         ' changes.
         For j = 1 To i
 
-            問題欄.Text = 問題欄.Text & WkEiji(CInt(rnd.Next(0, 46).ToString())).ToString
+            問題欄.Text = 問題欄.Text & WkKana(rnd.Next(0, 46))
 
         Next
 
@@ -150,44 +150,44 @@ Public Class Kana
         Dim wkFileName As String = "C:\StopB\Log.txt"
         Dim wkRecData As String
 
-        ' The file is overwritten, not appended. Earlier history survives only because Eiji_Load
+        ' The file is overwritten, not appended. Earlier history survives only because Kana_Load
         ' reloaded every line into LogTable.
         Dim sw As New System.IO.StreamWriter(wkFileName, False, System.Text.Encoding.Default)
 
-        Dim Conmg As String = "もう少しです。"
+        Dim wkComment As String = "もう少しです。"
 
         ' 8 or more correct is excellent, 0 to 4 is encouragement, and 5 to 7 keeps the default.
         If OkCnt > 7 Then
-            Conmg = "優秀です。"
+            wkComment = "優秀です。"
         ElseIf OkCnt < 5 Then
-            Conmg = "次回、頑張ろう。"
+            wkComment = "次回、頑張ろう。"
         End If
 
-        Dim pi As LogData.LogTableRow
-        Dim wkHdu As String
-        Dim wkHm As String
+        Dim wkRow As LogData.LogTableRow
+        Dim wkDate As String
+        Dim wkTime As String
 
-        wkHdu = Date.Today.ToString("yyyy/MM/dd")
+        wkDate = Date.Today.ToString("yyyy/MM/dd")
 
-        wkHm = Date.Now.ToString("yyyy/MM/dd HH:mm:ss")
+        wkTime = Date.Now.ToString("yyyy/MM/dd HH:mm:ss")
         ' The date plus a space is 11 characters, so this keeps the eight HH:mm:ss characters.
-        wkHm = wkHm.Substring(11, 8)
+        wkTime = wkTime.Substring(11, 8)
 
         ' A comma in the name would split the row, so it is written full-width.
         名前.Text = 名前.Text.Replace(",", "，")
-        LogData1.LogTable.AddLogTableRow(名前.Text, "アフターミー・かな", 難易度.Text, wkHdu, wkHm, OkCnt.ToString, Conmg, 名前.Text & "アフターミー・かな" & 難易度.Text)
+        LogData1.LogTable.AddLogTableRow(名前.Text, "アフターミー・かな", 難易度.Text, wkDate, wkTime, OkCnt.ToString, wkComment, 名前.Text & "アフターミー・かな" & 難易度.Text)
 
-        For Each pi In LogData1.LogTable
+        For Each wkRow In LogData1.LogTable
 
             'ファイルに書き込む
-            wkRecData = pi.名前.ToString & _
-                   "," & pi.区分１.ToString & _
-                   "," & pi.区分２.ToString & _
-                   "," & pi.日付.ToString & _
-                   "," & pi.時間.ToString & _
-                   "," & pi.得点.ToString & _
-                   "," & pi.備考.ToString & _
-                   "," & pi.SortKey.ToString
+            wkRecData = wkRow.名前.ToString & _
+                   "," & wkRow.区分１.ToString & _
+                   "," & wkRow.区分２.ToString & _
+                   "," & wkRow.日付.ToString & _
+                   "," & wkRow.時間.ToString & _
+                   "," & wkRow.得点.ToString & _
+                   "," & wkRow.備考.ToString & _
+                   "," & wkRow.SortKey.ToString
 
             sw.WriteLine(wkRecData)
 
@@ -195,19 +195,19 @@ Public Class Kana
 
         sw.Close()
 
-        Dim resWk As String = OkCnt.ToString & "問正解です。" & Conmg
-        Dim loh As New GameOver(resWk)
+        Dim resWk As String = OkCnt.ToString & "問正解です。" & wkComment
+        Dim frm As New GameOver(resWk)
 
-        loh.ShowDialog()
-        loh.Dispose()
+        frm.ShowDialog()
+        frm.Dispose()
 
     End Sub
     Private Sub btnKanaMan_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnKanaMan.Click
 
-        Dim loh As New KanaManu
+        Dim frm As New KanaManu
 
-        loh.ShowDialog()
-        loh.Dispose()
+        frm.ShowDialog()
+        frm.Dispose()
 
     End Sub
     Private Sub Timer2_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer2.Tick
