@@ -94,7 +94,7 @@ Public Class Eiji
 
         ' Next(0, 26) excludes 26, so the index stays within WkEiji's 0 to 25.
         For j = 1 To i
-            問題欄.Text = 問題欄.Text & WkEiji(CInt(rnd.Next(0, 26).ToString)).ToString
+            問題欄.Text = 問題欄.Text & WkEiji(rnd.Next(0, 26))
 
         Next
 
@@ -230,10 +230,10 @@ Public Class Eiji
 
         msgset = OkCnt.ToString & "問正解です。" & msg
 
-        Dim GaveOverForm As New GameOver(msgset)
+        Dim GameOverForm As New GameOver(msgset)
 
-        GaveOverForm.ShowDialog()
-        GaveOverForm.Dispose()
+        GameOverForm.ShowDialog()
+        GameOverForm.Dispose()
 
     End Sub
 
