@@ -18,7 +18,7 @@ Public Class Key
                             "I", "J", "K", "L", "M", "N", "O", "P", _
                             "Q", "R", "S", "T", "U", "V", "W", "X", "Y", "Z"}
 
-    Dim WkYUbi() As String = {"左人差し指", "左中指", "左薬指", "左小指", _
+    Dim WkYubi() As String = {"左人差し指", "左中指", "左薬指", "左小指", _
                             "右人差し指", "右中指", "右薬指", "右小指"}
 
     '-------------------------------------------------
@@ -41,7 +41,7 @@ Public Class Key
 
         'ログファイル読み取り
         Dim LogFilePath As String = "C:\StopB\Log.txt"    'ログファイル設定
-        Dim LogData As Long                 'ログファイルデータ量
+        Dim LogSize As Long                 'ログファイルデータ量
         Dim TxtSep As String                'ログデータ区切り文字（カンマ）
         Dim WkRec As String                 'ログデータ読み込み
         Dim WkData() As String              'ログデータ分割データ
@@ -62,9 +62,9 @@ Public Class Key
             'ステージテーブルにログファイルでデータセットする（WEB登録時のためのWEB用ログテーブル）
             '---------------------------------------------------------------------------------------------------
             'ログファイルのデータ量を取得
-            LogData = My.Computer.FileSystem.GetFileInfo(LogFilePath).Length
+            LogSize = My.Computer.FileSystem.GetFileInfo(LogFilePath).Length
             'データが存在するときはログファイル読み込み
-            If LogData <> 0 Then
+            If LogSize <> 0 Then
                 'ログファイル読み込み
                 Using sr As New System.IO.StreamReader(LogFilePath, System.Text.Encoding.Default)
                 ' Each line needs at least eight comma-separated fields or WkData(7) throws, and a
@@ -119,9 +119,9 @@ Public Class Key
         Dim Rnd1 As New System.Random
         ' Next's upper bound is exclusive: 0..25 covers all 26 letters and 0..7 all eight fingers,
         ' chosen independently of each other.
-        SvAns = WkEiji(Rnd1.Next(0, 26).ToString).ToString
+        SvAns = WkEiji(Rnd1.Next(0, 26))
         問題欄.Text = ""
-        問題欄.Text = WkYUbi(Rnd1.Next(0, 8).ToString).ToString & _
+        問題欄.Text = WkYubi(Rnd1.Next(0, 8)) & _
                    "で、　" & SvAns & _
                    "　　を押す。"
         解答欄.Text = ""
@@ -205,8 +205,8 @@ Public Class Key
     Private Sub LogWrite()
         'ログファイル出力
         Dim LogFilePath As String = "C:\StopB\Log.txt"
-        Dim LogMeg As String
-        Dim LogData As String
+        Dim LogMsg As String
+        Dim LogRec As String
         Dim WkDt As String
         Dim WkTime As String
         ' False overwrites the file, which is why Key_Load reloads earlier rows into LogTable
@@ -246,18 +246,18 @@ Public Class Key
         Dim rcd As LogData.LogTableRow
         For Each rcd In LogData1.LogTable
             ' The field order must match the order Key_Load reads back.
-            LogData = rcd.名前.ToString & "," & _
+            LogRec = rcd.名前.ToString & "," & _
             rcd.区分１.ToString & "," & rcd.区分２.ToString & "," & rcd.日付.ToString & "," & rcd.時間.ToString & "," & _
             rcd.得点.ToString & "," & rcd.備考.ToString & "," & rcd.SortKey.ToString
-            sw.WriteLine(LogData)
+            sw.WriteLine(LogRec)
         Next
 
         sw.Close()
 
         '6.終了メッセージ
-        LogMeg = OkCnt.ToString & "問正解です。" & Dis
+        LogMsg = OkCnt.ToString & "問正解です。" & Dis
 
-        Dim frm As New GameOver(LogMeg)
+        Dim frm As New GameOver(LogMsg)
         frm.ShowDialog()
         frm.Dispose()
 
