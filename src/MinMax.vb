@@ -26,10 +26,8 @@ Public Class MinMax
         Dim logline As String
         Dim logitems As String() 'CSVファイルの各列項目がセットされる配列
         Dim D As String = ","
-        Dim temp1 As Boolean = My.Computer.FileSystem.FileExists(fn)
-        If temp1 = True Then
-            Dim temp2 As Long = My.Computer.FileSystem.GetFileInfo(fn).Length
-            If Not temp2 = 0 Then
+        If My.Computer.FileSystem.FileExists(fn) Then
+            If Not My.Computer.FileSystem.GetFileInfo(fn).Length = 0 Then
                 ' The encoding must match the writer in LogWrite.
                 Using reader As New System.IO.StreamReader(fn, System.Text.Encoding.Default)
                 While reader.Peek() >= 0
@@ -193,7 +191,7 @@ Public Class MinMax
     '得点獲得後処理
     Private Sub LogWrite()
         Dim Msg As String
-        Dim Hikisu As String
+        Dim tTimeStr As String
 
         Dim fn As String = "C:\StopB\Log.txt"
         Dim logline As String
@@ -210,9 +208,9 @@ Public Class MinMax
 
         '時刻取得
         SysDT = DateTime.Now
-        Hikisu = SysDT.ToString("yyyy/MM/dd HH:mm:ss")
+        tTimeStr = SysDT.ToString("yyyy/MM/dd HH:mm:ss")
         ' Characters 11 to 18 of this fixed format are HH:mm:ss.
-        Hikisu = Hikisu.Substring(11, 8)
+        tTimeStr = tTimeStr.Substring(11, 8)
 
         '備考
         If CntTot9 > 20 Then
@@ -224,7 +222,7 @@ Public Class MinMax
         '新しいレコードをログファイルに書込
         ' A comma in the name would split the row, so it is written full-width.
         名前.Text = 名前.Text.Replace(",", "，")
-        LogData1.LogTable.AddLogTableRow(名前.Text, "MinMax", 難易度.Text, tDateStr, Hikisu, CntTot.Text, msg2, 名前.Text & "MinMax" & 難易度.Text)
+        LogData1.LogTable.AddLogTableRow(名前.Text, "MinMax", 難易度.Text, tDateStr, tTimeStr, CntTot.Text, msg2, 名前.Text & "MinMax" & 難易度.Text)
         For Each r In LogData1.LogTable
             logline = r.名前.ToString() & "," & r.区分１.ToString() & "," & r.区分２.ToString() & "," & r.日付.ToString() & "," & r.時間.ToString() & "," & r.得点.ToString() & "," & r.備考.ToString() & "," & r.SortKey.ToString()
             w1.WriteLine(logline)                           '　ログファイル書込
