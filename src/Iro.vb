@@ -33,7 +33,7 @@ Public Class Iro
         Me.Timer1.Interval = 500
 
         Const LogPath As String = "C:\StopB\Log.txt"
-        Dim sComment As String = ","
+        Dim sDelimiter As String = ","
         If My.Computer.FileSystem.FileExists(LogPath) Then
             Dim lLength As Long = My.Computer.FileSystem.GetFileInfo(LogPath).Length
             ' An empty file is skipped, so the table starts with no rows.
@@ -42,7 +42,7 @@ Public Class Iro
                 Using sr As New System.IO.StreamReader(LogPath, System.Text.Encoding.Default)
                 While sr.Peek() >= 0
                     Dim line As String = sr.ReadLine()
-                    Dim fld() As String = line.Split(sComment)
+                    Dim fld() As String = line.Split(sDelimiter)
                     ' Every log line needs at least eight comma-separated fields, or indexing
                     ' throws. Any fields past the eighth are dropped.
                     Me.LogData1.LogTable.AddLogTableRow(fld(0).ToString, fld(1).ToString, fld(2).ToString, fld(3).ToString, fld(4).ToString, fld(5).ToString, fld(6).ToString, fld(7).ToString)
@@ -89,11 +89,11 @@ Public Class Iro
                 wkSwReturn = "OK"
                 ' This round's answers are passed to the answer dialog and carried into the next
                 ' question dialog. On the first round they are empty.
-                a1 = IroQ.Iro1a.Text.ToString : a2 = IroQ.Iro2a.Text.ToString
-                a3 = IroQ.Iro3a.Text.ToString : a4 = IroQ.Iro4a.Text.ToString
-                a5 = IroQ.Iro5a.Text.ToString : a6 = IroQ.Iro6a.Text.ToString
-                a7 = IroQ.Iro7a.Text.ToString : a8 = IroQ.Iro8a.Text.ToString
-                a9 = IroQ.Iro9a.Text.ToString
+                a1 = IroQ.Iro1a.Text : a2 = IroQ.Iro2a.Text
+                a3 = IroQ.Iro3a.Text : a4 = IroQ.Iro4a.Text
+                a5 = IroQ.Iro5a.Text : a6 = IroQ.Iro6a.Text
+                a7 = IroQ.Iro7a.Text : a8 = IroQ.Iro8a.Text
+                a9 = IroQ.Iro9a.Text
 
                 Dim IroA As New IroA(a0, a1, a2, a3, a4, a5, a6, a7, a8, a9)
                 IroA.ShowDialog()
@@ -106,7 +106,7 @@ Public Class Iro
                 Else
                     wkSwReturn = "OK"
                     ' Both values are compared as text.
-                    If IroA.AnsNo.Text.ToString = IroA.Ans.Text Then
+                    If IroA.AnsNo.Text = IroA.Ans.Text Then
                         OkCnt += 1
                     End If
                 End If
@@ -154,24 +154,23 @@ Public Class Iro
         '色々
         Const LOG_ITEM As String = "色々ゲーム"
         Dim LogPath As String = "C:\StopB"
-        Dim DirExsit As Boolean = My.Computer.FileSystem.DirectoryExists(LogPath)
+        Dim DirExist As Boolean = My.Computer.FileSystem.DirectoryExists(LogPath)
         Dim LogFile As String = "C:\StopB\Log.txt"
-        Dim FileExsit As Boolean = My.Computer.FileSystem.FileExists(LogFile)
         ' If the directory is missing, nothing is written and no error is raised.
-        If DirExsit Then
+        If DirExist Then
             ' Append is off, so the whole file is rewritten from LogTable, which holds every line
             ' read at load plus the rows added since. History that never reached the table is not
             ' written back.
             Dim SW As New System.IO.StreamWriter(LogFile, False, System.Text.Encoding.Default)
 
             Dim Rec As String
-            Dim Key As String
+            Dim NowTime As String
             Dim TODAY As String
             TODAY = Date.Today.ToString("yyyy/MM/dd")
-            Key = DateTime.Now.ToString("yyyy/MM/dd HH:mm:ss")
+            NowTime = DateTime.Now.ToString("yyyy/MM/dd HH:mm:ss")
             ' Characters 11 to 18 of the fixed pattern yyyy/MM/dd HH:mm:ss are the time. For
             ' example, "…/dd 14:05:09" gives "14:05:09".
-            Key = Key.Substring(11, 8)
+            NowTime = NowTime.Substring(11, 8)
             ' A comma in the name would split the row, so it is written full-width.
             Me.名前.Text = Me.名前.Text.Replace(",", "，")
             Me.LogData1.LogTable.AddLogTableRow( _
@@ -179,7 +178,7 @@ Public Class Iro
                            LOG_ITEM, _
                            Me.難易度.Text, _
                            TODAY, _
-                           Key, _
+                           NowTime, _
                            OkCnt, _
                           "　問正解です。", _
                            Me.名前.Text & LOG_ITEM & Me.難易度.Text)
