@@ -15,9 +15,9 @@ Public Class Time
         Const FName As String = "C:\StopB\Log.txt"
         Dim s() As String
         Dim ss As String
-        Dim bak As Boolean
-        bak = My.Computer.FileSystem.FileExists(FName)
-        If bak Then
+        Dim FExists As Boolean
+        FExists = My.Computer.FileSystem.FileExists(FName)
+        If FExists Then
             If My.Computer.FileSystem.GetFileInfo(FName).Length = 0 Then
                 '何もしない
             Else
@@ -141,28 +141,20 @@ Public Class Time
         '変数宣言
         Dim strFName As String
         Dim strFCont As String
-        Dim drines As LogData.LogTableRow
+        Dim drLog As LogData.LogTableRow
         'ファイルを特定する
         strFName = "C:\StopB\Log.txt"
         'ストリームに書き込む
         Dim sw As New System.IO.StreamWriter(strFName, False, System.Text.Encoding.Default)
-        Dim tmp As String
-        tmp = "まずまずです。"
-        Dim PC As String
-        PC = DateTime.Today.ToString.Substring(0, 10)
-        Dim PT As String
-        PT = DateTime.Now.ToString("yyyy/MM/dd HH:mm:ss")
-        PT = PT.Substring(11, 8)
-
-        For Each drines In LogData1.LogTable
-            strFCont = drines.名前.ToString _
-                     & "," & drines.区分１.ToString _
-                     & "," & drines.区分２.ToString _
-                     & "," & drines.日付.ToString _
-                     & "," & drines.時間.ToString _
-                     & "," & drines.得点.ToString _
-                     & "," & drines.備考.ToString _
-                     & "," & drines.SortKey.ToString
+        For Each drLog In LogData1.LogTable
+            strFCont = drLog.名前.ToString _
+                     & "," & drLog.区分１.ToString _
+                     & "," & drLog.区分２.ToString _
+                     & "," & drLog.日付.ToString _
+                     & "," & drLog.時間.ToString _
+                     & "," & drLog.得点.ToString _
+                     & "," & drLog.備考.ToString _
+                     & "," & drLog.SortKey.ToString
             ' Fields go out in the same order Time_Load reads them. A comma inside a field would
             ' shift the columns on reload.
             sw.WriteLine(strFCont)
