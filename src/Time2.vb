@@ -14,7 +14,7 @@ Public Class Time2
         ' One tick is half a second, so kankaku 6 gives level 1's 3 seconds per kana and kankaku 1
         ' gives level 4's 0.5 seconds.
         Timer1.Interval = 500
-        Dim strxFile As String = "C:\StopB\Log.txt"
+        Dim strFile As String = "C:\StopB\Log.txt"
         Dim strReturn As String
         Dim strDivision As String = ","
         Dim ret As Boolean
@@ -23,32 +23,32 @@ Public Class Time2
         '履歴テーブル
         Dim strLogs() As String
 
-        ret = My.Computer.FileSystem.FileExists(strxFile)
+        ret = My.Computer.FileSystem.FileExists(strFile)
         If ret = True Then
-            lng = My.Computer.FileSystem.GetFileInfo(strxFile).Length
+            lng = My.Computer.FileSystem.GetFileInfo(strFile).Length
 
             ' An absent or empty log leaves LogTable with no rows.
             If lng <> 0 Then
                 ' Encoding.Default is the system ANSI code page, the same one LogWrite writes
                 ' with.
-                Using srad As New System.IO.StreamReader(strxFile, System.Text.Encoding.Default)
+                Using sr As New System.IO.StreamReader(strFile, System.Text.Encoding.Default)
 
-                Do While srad.Peek >= 0
+                Do While sr.Peek >= 0
                     '1行読む
-                    strReturn = srad.ReadLine()
+                    strReturn = sr.ReadLine()
                     ' Each line needs at least eight comma-separated fields; fewer throws on the
                     ' index, and extras are dropped. A field that holds a comma shifts every later
                     ' field.
                     strLogs = strReturn.Split(CChar(strDivision))
                     LogData1.LogTable.AddLogTableRow( _
-                                       CStr(strLogs(0).ToString), _
-                                       CStr(strLogs(1).ToString), _
-                                       CStr(strLogs(2).ToString), _
-                                       CStr(strLogs(3).ToString), _
-                                       CStr(strLogs(4).ToString), _
-                                       CStr(strLogs(5).ToString), _
-                                       CStr(strLogs(6).ToString), _
-                                       CStr(strLogs(7).ToString))
+                                       strLogs(0).ToString, _
+                                       strLogs(1).ToString, _
+                                       strLogs(2).ToString, _
+                                       strLogs(3).ToString, _
+                                       strLogs(4).ToString, _
+                                       strLogs(5).ToString, _
+                                       strLogs(6).ToString, _
+                                       strLogs(7).ToString)
                 Loop
 
                 End Using
@@ -172,24 +172,14 @@ Public Class Time2
     End Sub
 
     Private Sub LogWrite()
-        Dim strxFile As String = "C:\StopB\Log.txt"
-        Dim strWrite As String
-        Dim strTime As String
-        Dim strDate As String
-        Dim srad As IO.StreamWriter
+        Dim strFile As String = "C:\StopB\Log.txt"
+        Dim sw As IO.StreamWriter
         Dim logRec As LogData.LogTableRow
         Dim strRec As String
-        Dim strHyouka As String
-        strHyouka = "まずまずです。"
 
         ' False truncates the file, so the whole table, including the rows loaded at start, is
         ' written back.
-        srad = New IO.StreamWriter(strxFile, False, System.Text.Encoding.Default)
-
-        strDate = Date.Today.ToString.Substring(0, 10)
-        strTime = Date.Now.ToString("yyyy/MM/dd HH:mm:ss")
-        ' In the fixed pattern, characters 11 to 18 are HH:mm:ss.
-        strTime = strTime.Substring(11, 8)
+        sw = New IO.StreamWriter(strFile, False, System.Text.Encoding.Default)
 
         ' Columns go out in the order Time2_Load reads them back.
         For Each logRec In LogData1.LogTable
@@ -202,9 +192,9 @@ Public Class Time2
                    + logRec.備考.ToString + "," _
                    + logRec.SortKey.ToString
 
-            srad.WriteLine(strRec)
+            sw.WriteLine(strRec)
         Next
-        srad.Close()
+        sw.Close()
     End Sub
 
     ''' <summary>
