@@ -278,11 +278,9 @@ Public Class menu
 
     Private Sub Timer2_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer2.Tick
         Dim r As New Random
-        Dim str As String
         ' Next(0, 6) returns 0 to 5, which matches Maximum = 5 set in TimeStart. A value above
         ' Maximum would throw when assigned to Value.
-        str = r.Next(0, 6).ToString
-        ProgressBar1.Value = CType(str, Integer)
+        ProgressBar1.Value = r.Next(0, 6)
 
     End Sub
 
@@ -375,7 +373,7 @@ Public Class menu
                     ' Text comparison on the first 10 characters. It orders by date only when both
                     ' strings start with a fixed-width, year-first date, and a shorter string
                     ' makes Substring throw. Rows dated on or before the cutoff are dropped.
-                    If NowDate.ToString.Substring(0, 10) < r.日付.ToString.Substring(0, 10) Then
+                    If NowDate.Substring(0, 10) < r.日付.ToString.Substring(0, 10) Then
                         SW.WriteLine(PlusV)
                     End If
                 Next
