@@ -2,15 +2,14 @@ Public Class Log
     Private Sub Log_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Dim spChar() As Char
-        Dim strArray As String
+        Dim strDelimiter As String
         Dim bExFlg As Boolean
         Dim iFileLen As Long = 0
         Dim fileLogName As String
-        Dim i As Integer = 0 'フィールド数
 
         fileLogName = "C:\StopB\Log.txt"
-        strArray = ","
-        spChar = strArray.ToCharArray()
+        strDelimiter = ","
+        spChar = strDelimiter.ToCharArray()
 
         bExFlg = My.Computer.FileSystem.FileExists(fileLogName)
 
@@ -24,7 +23,7 @@ Public Class Log
                 Using sr As New System.IO.StreamReader(fileLogName, _
                                                     System.Text.Encoding.Default)
                 Dim line As String
-                Dim lines() As String
+                Dim items() As String
 
                 ' The grid is unbound while the rows go in and bound again before the sort.
                 Me.LogTableDgv.DataSource = Nothing
@@ -32,19 +31,19 @@ Public Class Log
 
                     line = sr.ReadLine()
 
-                    lines = line.Split(spChar)
+                    items = line.Split(spChar)
 
                     ' Every line, including the last, must hold at least eight comma-separated
                     ' fields or this throws. Fields past the eighth are dropped. No field may
                     ' contain a comma, since saving joins with commas and does no quoting.
-                    Me.LogData.LogTable.AddLogTableRow(lines(0).ToString, _
-                                                       lines(1).ToString, _
-                                                       lines(2).ToString, _
-                                                       lines(3).ToString, _
-                                                       lines(4).ToString, _
-                                                       lines(5).ToString, _
-                                                       lines(6).ToString, _
-                                                       lines(7).ToString)
+                    Me.LogData.LogTable.AddLogTableRow(items(0).ToString, _
+                                                       items(1).ToString, _
+                                                       items(2).ToString, _
+                                                       items(3).ToString, _
+                                                       items(4).ToString, _
+                                                       items(5).ToString, _
+                                                       items(6).ToString, _
+                                                       items(7).ToString)
 
                 End While
                 Me.LogTableDgv.DataSource = LogTableBindingSource
@@ -186,19 +185,19 @@ Public Class Log
         ' 一レコードずつ処理し、Bestレコードを作成
         '-------------------------------------
         Dim spChar() As Char
-        Dim strArray As String
+        Dim strDelimiter As String
         Dim bExFlg As Boolean
         Dim iFileLen As Long = 0
         Dim LineItem() As String
         Dim best() As Integer = {0, 0, 0, 0, 0}
-        Dim strBefor As String = "init" ' Sort前回の値
+        Dim strBefore As String = "init" ' Sort前回の値
         Dim strAfter As String = "" ' Sort今回の値
         Dim strAfterName As String = ""
         Dim strAfterKubun1 As String = ""
         Dim strAfterKubun2 As String = ""
 
-        strArray = ","
-        spChar = strArray.ToCharArray()
+        strDelimiter = ","
+        spChar = strDelimiter.ToCharArray()
 
         bExFlg = My.Computer.FileSystem.FileExists(fileBestName)
 
@@ -215,10 +214,10 @@ Public Class Log
                     line = sr.ReadLine()
                     LineItem = line.Split(spChar)
 
-                    ' The first line only seeds the group. strBefor acts as a first-line flag, not
+                    ' The first line only seeds the group. strBefore acts as a first-line flag, not
                     ' a stored value.
-                    If strBefor = "init" Then
-                        strBefor = "not"
+                    If strBefore = "init" Then
+                        strBefore = "not"
                         strAfterName = LineItem(0).ToString
                         strAfterKubun1 = LineItem(1).ToString
                         strAfterKubun2 = LineItem(2).ToString
