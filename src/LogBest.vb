@@ -9,10 +9,8 @@ Public Class LogBest
         Dim delimitChar() As Char = strDelimit.ToCharArray
         Dim resBest As Boolean
         Dim iLogBest As Long
-        Dim idxBest As Integer
 
         resBest = My.Computer.FileSystem.FileExists(bestfilePath)
-        idxBest = 0
 
         If resBest = True Then
             iLogBest = My.Computer.FileSystem.GetFileInfo(bestfilePath).Length
