@@ -6,7 +6,7 @@ Public Class Record
     Private Sub Record_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Dim FullPath As String
-        Dim Split() As Char
+        Dim DelimChar() As Char
         Dim Delim As String
         Dim FileExists As Boolean
         Dim FileSize As Long
@@ -26,7 +26,7 @@ Public Class Record
 
         FullPath = "C:\StopB\Record.txt"
         Delim = ","
-        Split = Delim.ToCharArray
+        DelimChar = Delim.ToCharArray
 
         FileExists = My.Computer.FileSystem.FileExists(FullPath)
         SIndex = 0
@@ -51,7 +51,7 @@ Public Class Record
                     ' Each line must have at least nine comma-separated fields, or ArrayData(8)
                     ' throws. RecordWrite writes a comma typed inside a field full-width, so it
                     ' does not become an extra column here.
-                    ArrayData = stBuffer.Split(Split)
+                    ArrayData = stBuffer.Split(DelimChar)
 
                     Me.RecordDataSet.RecordTable.AddRecordTableRow(ArrayData(0).ToString, ArrayData(1).ToString, ArrayData(2).ToString, ArrayData(3).ToString, ArrayData(4).ToString, ArrayData(5).ToString, ArrayData(6).ToString, ArrayData(7).ToString, ArrayData(8).ToString)
                     ' This compares dates as strings, which only orders them correctly in
@@ -116,7 +116,6 @@ Public Class Record
     Private Sub btnRecordNew_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRecordNew.Click
 
         Dim RecordPop As RecordUp = New RecordUp
-        Dim CountPop As Integer = 0
 
         Dim RowCount As Integer
         Dim i As Integer
@@ -160,16 +159,16 @@ Public Class Record
         Dim FullPath As String
         Dim FileExists As Boolean
         Dim FileSize As Long
-        Dim I2 As Integer
-        Dim Y As String
-        Dim C1 As String
-        Dim C2 As String
-        Dim I3 As String
-        Dim K1 As String
-        Dim K2 As String
-        Dim A1 As String
-        Dim P As String
-        Dim A As String
+        Dim RowIndex As Integer
+        Dim RecDate As String
+        Dim Category As String
+        Dim Content As String
+        Dim Remarks As String
+        Dim BodyHeight As String
+        Dim Weight As String
+        Dim Standard As String
+        Dim Pressure As String
+        Dim Attached As String
 
         ' ダイアログの結果を保存する変数
         Dim r As DialogResult
@@ -189,20 +188,20 @@ Public Class Record
                 If Me.RecordDgv.CurrentRow.IsNewRow Then Exit Sub
                 ' An edit changes only the grid. The file is rewritten later, by the Return or
                 ' Output buttons.
-                I2 = Me.RecordDgv.CurrentRow.Index
-                Y = Me.RecordDgv.Rows(I2).Cells(0).Value.ToString
-                C1 = Me.RecordDgv.Rows(I2).Cells(1).Value.ToString
-                C2 = Me.RecordDgv.Rows(I2).Cells(2).Value.ToString
-                I3 = Me.RecordDgv.Rows(I2).Cells(3).Value.ToString
-                K1 = Me.RecordDgv.Rows(I2).Cells(4).Value.ToString
-                K2 = Me.RecordDgv.Rows(I2).Cells(5).Value.ToString
-                A1 = Me.RecordDgv.Rows(I2).Cells(6).Value.ToString
-                P = Me.RecordDgv.Rows(I2).Cells(7).Value.ToString
-                A = Me.RecordDgv.Rows(I2).Cells(8).Value.ToString
+                RowIndex = Me.RecordDgv.CurrentRow.Index
+                RecDate = Me.RecordDgv.Rows(RowIndex).Cells(0).Value.ToString
+                Category = Me.RecordDgv.Rows(RowIndex).Cells(1).Value.ToString
+                Content = Me.RecordDgv.Rows(RowIndex).Cells(2).Value.ToString
+                Remarks = Me.RecordDgv.Rows(RowIndex).Cells(3).Value.ToString
+                BodyHeight = Me.RecordDgv.Rows(RowIndex).Cells(4).Value.ToString
+                Weight = Me.RecordDgv.Rows(RowIndex).Cells(5).Value.ToString
+                Standard = Me.RecordDgv.Rows(RowIndex).Cells(6).Value.ToString
+                Pressure = Me.RecordDgv.Rows(RowIndex).Cells(7).Value.ToString
+                Attached = Me.RecordDgv.Rows(RowIndex).Cells(8).Value.ToString
 
 
                 ' ダイアログを作成
-                Dim RecordPop As RecordUp = New RecordUp(Y, C1, C2, I3, K1, K2, A1, P, A)
+                Dim RecordPop As RecordUp = New RecordUp(RecDate, Category, Content, Remarks, BodyHeight, Weight, Standard, Pressure, Attached)
 
                 ' This must run before Merge so that the dialog receives the reordered list.
                 PopUpGen()
@@ -213,15 +212,15 @@ Public Class Record
                 r = RecordPop.ShowDialog()
 
                 If r = Windows.Forms.DialogResult.OK Then
-                    Me.RecordDgv.Rows(I2).Cells(0).Value = RecordPop.年.Text & "/" & RecordPop.月.Text & "/" & RecordPop.日.Text
-                    Me.RecordDgv.Rows(I2).Cells(1).Value = RecordPop.記録区分.Text
-                    Me.RecordDgv.Rows(I2).Cells(2).Value = RecordPop.記録内容.Text
-                    Me.RecordDgv.Rows(I2).Cells(3).Value = RecordPop.備考.Text
-                    Me.RecordDgv.Rows(I2).Cells(4).Value = RecordPop.身長.Text
-                    Me.RecordDgv.Rows(I2).Cells(5).Value = RecordPop.体重.Text
-                    Me.RecordDgv.Rows(I2).Cells(6).Value = RecordPop.標準体重.Text
-                    Me.RecordDgv.Rows(I2).Cells(7).Value = RecordPop.血圧.Text
-                    Me.RecordDgv.Rows(I2).Cells(8).Value = RecordPop.添付ファイル.Text
+                    Me.RecordDgv.Rows(RowIndex).Cells(0).Value = RecordPop.年.Text & "/" & RecordPop.月.Text & "/" & RecordPop.日.Text
+                    Me.RecordDgv.Rows(RowIndex).Cells(1).Value = RecordPop.記録区分.Text
+                    Me.RecordDgv.Rows(RowIndex).Cells(2).Value = RecordPop.記録内容.Text
+                    Me.RecordDgv.Rows(RowIndex).Cells(3).Value = RecordPop.備考.Text
+                    Me.RecordDgv.Rows(RowIndex).Cells(4).Value = RecordPop.身長.Text
+                    Me.RecordDgv.Rows(RowIndex).Cells(5).Value = RecordPop.体重.Text
+                    Me.RecordDgv.Rows(RowIndex).Cells(6).Value = RecordPop.標準体重.Text
+                    Me.RecordDgv.Rows(RowIndex).Cells(7).Value = RecordPop.血圧.Text
+                    Me.RecordDgv.Rows(RowIndex).Cells(8).Value = RecordPop.添付ファイル.Text
                     Me.RecordDgv.Sort(RecordDgv.Columns(0), System.ComponentModel.ListSortDirection.Ascending)
                     ' The sort rebuilds the rows, so the odd years are shaded again.
                     For i As Integer = 0 To RecordDgv.RowCount - 2
@@ -525,7 +524,7 @@ Public Class Record
         RecordDgvSel.RowHeadersDefaultCellStyle.BackColor = Color.Plum
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSel3.Click
+    Private Sub btnSel3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSel3.Click
 
         Dim RowCount As Integer
         Dim i As Integer
@@ -555,8 +554,7 @@ Public Class Record
     Private Sub btnOut_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOut.Click
         Dim FullPath As String
         Dim Data As String
-        Dim SwirtMsg As String
-        Dim File As String
+        Dim WriteMsg As String
         Dim RowCount As Integer
         Dim i As Integer
 
@@ -576,15 +574,14 @@ Public Class Record
         'StreamWriterの後始末
         sw.Close()
 
-        SwirtMsg = "以下のファイルを作成しました。"
-        File = "C:\StopB\SelectMyself.txt"
+        WriteMsg = "以下のファイルを作成しました。"
 
         ' RowCount - 1 leaves out the new-entry row, so the count shown is the number of exported
         ' rows.
-        MsgBox(SwirtMsg & vbCrLf & File & vbCrLf & (RowCount - 1).ToString & " 件です。")
+        MsgBox(WriteMsg & vbCrLf & FullPath & vbCrLf & (RowCount - 1).ToString & " 件です。")
     End Sub
 
-    Private Sub move１_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles move1.Click
+    Private Sub move1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles move1.Click
 
     End Sub
 
