@@ -70,7 +70,7 @@ Public Class RecordUp
     End Sub
 
     'ファイルのクリックイベント
-    Private Sub LinkLabel1_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles 添付ファイルLink.LinkClicked
+    Private Sub 添付ファイルLink_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles 添付ファイルLink.LinkClicked
         Try
 
             ' This opens the path in the text box, so a file picked with btnRefer or typed in is the
