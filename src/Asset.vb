@@ -17,18 +17,17 @@ Public Class Asset
         Dim Separator As String = ","
         Dim c() As Char = Separator.ToCharArray()
         Dim flg As Boolean = My.Computer.FileSystem.FileExists(filename)
-        Dim lngJigyo As Long
-        Dim JigyoStrRtn As String()
-        Dim JigyoStr As String
-        Dim KekkaStr As String
+        Dim lngFileLen As Long
+        Dim strItems As String()
+        Dim strLine As String
         Dim Row As Integer = 0
 
         If flg = True Then
 
-            lngJigyo = My.Computer.FileSystem.GetFileInfo(filename).Length
+            lngFileLen = My.Computer.FileSystem.GetFileInfo(filename).Length
 
             ' An empty file adds no total rows, so later total updates find nothing to change.
-            If lngJigyo <> 0 Then
+            If lngFileLen <> 0 Then
                 iro = 0
                 Using sr As New StreamReader(filename, _
                   System.Text.Encoding.Default)
@@ -38,24 +37,24 @@ Public Class Asset
                 ' 読み込みできる文字がなくなるまで繰り返す
                 Do While sr.Peek() >= 0
                     ' ファイルを 1 行ずつ読み込む
-                    KekkaStr = sr.ReadLine()
-                    JigyoStrRtn = KekkaStr.Split(c)
+                    strLine = sr.ReadLine()
+                    strItems = strLine.Split(c)
                     ' Each line needs at least six comma-separated fields, or the indexing throws.
                     ' A comma inside a field shifts the columns that follow it.
-                    AssetData.AssetTable.AddAssetTableRow(JigyoStrRtn(0).ToString, JigyoStrRtn(1).ToString, JigyoStrRtn(2).ToString, JigyoStrRtn(3).ToString, JigyoStrRtn(4).ToString, JigyoStrRtn(5).ToString)
+                    AssetData.AssetTable.AddAssetTableRow(strItems(0).ToString, strItems(1).ToString, strItems(2).ToString, strItems(3).ToString, strItems(4).ToString, strItems(5).ToString)
                     iro = iro + 1
-                    If JigyoStrRtn(1).ToString = "預貯金" Then
+                    If strItems(1).ToString = "預貯金" Then
                         ' Integer.Parse throws on non-numeric values, and the totals are limited
                         ' to the Integer range.
-                        SumYokin = SumYokin + Integer.Parse(JigyoStrRtn(2).ToString)
+                        SumYokin = SumYokin + Integer.Parse(strItems(2).ToString)
                     End If
-                    If JigyoStrRtn(1).ToString = "負債" Then
-                        SumFusai = SumFusai + Integer.Parse(JigyoStrRtn(2).ToString)
+                    If strItems(1).ToString = "負債" Then
+                        SumFusai = SumFusai + Integer.Parse(strItems(2).ToString)
                     End If
                     ' This compares the dates as text, so it only orders correctly when both sides
                     ' use the same zero-padded year/month/day layout, the one today's date is taken
                     ' in. Row ends up as the number of entries dated before today.
-                    If JigyoStrRtn(0).ToString < DateTime.Today.ToString("yyyy/MM/dd") Then
+                    If strItems(0).ToString < DateTime.Today.ToString("yyyy/MM/dd") Then
                         Row = Row + 1
                     End If
                 Loop
@@ -136,7 +135,7 @@ Public Class Asset
 
         Dim filename As String = "C:\StopB\Asset.txt"
         Dim flg As Boolean = My.Computer.FileSystem.FileExists(filename)
-        Dim lngJigyo As Long
+        Dim lngFileLen As Long
         Dim strAssetTableDgv6 As String
         Dim strAssetTableDgv5 As String
         Dim strAssetTableDgv4 As String
@@ -151,10 +150,10 @@ Public Class Asset
         ' ファイルが存在するなら
         If flg = True Then
             ' ファイル長の算出
-            lngJigyo = My.Computer.FileSystem.GetFileInfo(filename).Length
+            lngFileLen = My.Computer.FileSystem.GetFileInfo(filename).Length
             ' A file longer than the encoding's preamble is the only check that there are rows to
             ' edit. The grid itself is not checked.
-            If lngJigyo > System.Text.Encoding.Default.GetPreamble().Length Then
+            If lngFileLen > System.Text.Encoding.Default.GetPreamble().Length Then
 
                 ' The new-entry row holds no record to edit.
                 If AssetTableDgv.CurrentRow.IsNewRow Then Exit Sub
@@ -204,14 +203,14 @@ Public Class Asset
 
         Dim filename As String = "C:\StopB\Asset.txt"
         Dim flg As Boolean = My.Computer.FileSystem.FileExists(filename)
-        Dim lngJigyo As Long
+        Dim lngFileLen As Long
         Dim iRow As Integer
 
         ' ファイルが存在するなら
         If flg = True Then
             ' ファイル長の算出
-            lngJigyo = My.Computer.FileSystem.GetFileInfo(filename).Length
-            If lngJigyo > System.Text.Encoding.Default.GetPreamble().Length Then
+            lngFileLen = My.Computer.FileSystem.GetFileInfo(filename).Length
+            If lngFileLen > System.Text.Encoding.Default.GetPreamble().Length Then
 
                 ' The new-entry row holds no record to delete.
                 If AssetTableDgv.CurrentRow.IsNewRow Then Exit Sub
@@ -273,7 +272,7 @@ Public Class Asset
     Private Sub AssetWrite()
 
         Dim filename As String = "C:\StopB\Asset.txt"
-        Dim KekkaStr As String
+        Dim strLine As String
         Dim rowAssetTable As AssetData.AssetTableRow
         ' This overwrites the file. Encoding.Default matches the reader used on load.
         Dim sw As New StreamWriter(filename, False, _
@@ -284,10 +283,10 @@ Public Class Asset
 
             ' Fields are joined with commas and no quoting, which matches the plain Split used on
             ' load, so a comma typed into a field is written full-width.
-            KekkaStr = rowAssetTable.年月日.Replace(",", "，") + "," + rowAssetTable.資産区分.Replace(",", "，") + "," + rowAssetTable.資産価値.ToString.Replace(",", "，") + "," + rowAssetTable.単位.Replace(",", "，") + "," + rowAssetTable.資産内容.Replace(",", "，") + "," + rowAssetTable.備考.Replace(",", "，")
+            strLine = rowAssetTable.年月日.Replace(",", "，") + "," + rowAssetTable.資産区分.Replace(",", "，") + "," + rowAssetTable.資産価値.ToString.Replace(",", "，") + "," + rowAssetTable.単位.Replace(",", "，") + "," + rowAssetTable.資産内容.Replace(",", "，") + "," + rowAssetTable.備考.Replace(",", "，")
             If rowAssetTable.資産区分 = "預貯金合計" Or rowAssetTable.資産区分 = "負債合計" Then
             Else
-                sw.WriteLine(KekkaStr)
+                sw.WriteLine(strLine)
             End If
 
         Next
