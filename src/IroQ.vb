@@ -271,7 +271,7 @@ Public Class IroQ
                   , ByVal No4 As String) As String
 
         Dim wkIroNo As String
-        Do Until 1 = 0
+        Do
             wkIroNo = rnd.Next(0, 80).ToString
 
             If No1 <> wkIroNo Then
@@ -291,7 +291,7 @@ Public Class IroQ
                , ByVal No4 As String) As String
 
         Dim wkIroNo As String
-        Do Until 1 = 0
+        Do
             wkIroNo = rnd.Next(0, 80).ToString
 
             If No1 <> wkIroNo Then
@@ -313,7 +313,7 @@ Public Class IroQ
             , ByVal No4 As String) As String
 
         Dim wkIroNo As String
-        Do Until 1 = 0
+        Do
             wkIroNo = rnd.Next(0, 80).ToString
 
             If No1 <> wkIroNo Then
@@ -337,7 +337,7 @@ Public Class IroQ
                , ByVal No4 As String) As String
 
         Dim wkIroNo As String
-        Do Until 1 = 0
+        Do
             wkIroNo = rnd.Next(0, 80).ToString
 
             If No1 <> wkIroNo Then
