@@ -337,7 +337,7 @@ Public Class menu
         Dim ChkFileName As Boolean
         Dim ChkFileSize As Long
         Dim ReadData As String
-        Dim PlusV As String
+        Dim WriteData As String
         Dim NowDate As String
 
         ChkFileName = My.Computer.FileSystem.FileExists(FileName)
@@ -369,12 +369,12 @@ Public Class menu
                 ' the stored date strings.
                 NowDate = Date.Today.AddDays(-180).ToString("yyyy/MM/dd")
                 For Each r As LogData.LogTableRow In LogData1.LogTable
-                    PlusV = r.名前.ToString() & "," & r.区分１.ToString() & "," & r.区分２.ToString() & "," & r.日付.ToString() & "," & r.時間.ToString() & "," & r.得点.ToString() & "," & r.備考.ToString() & "," & r.SortKey.ToString()
+                    WriteData = r.名前.ToString() & "," & r.区分１.ToString() & "," & r.区分２.ToString() & "," & r.日付.ToString() & "," & r.時間.ToString() & "," & r.得点.ToString() & "," & r.備考.ToString() & "," & r.SortKey.ToString()
                     ' Text comparison on the first 10 characters. It orders by date only when both
                     ' strings start with a fixed-width, year-first date, and a shorter string
                     ' makes Substring throw. Rows dated on or before the cutoff are dropped.
                     If NowDate.Substring(0, 10) < r.日付.ToString.Substring(0, 10) Then
-                        SW.WriteLine(PlusV)
+                        SW.WriteLine(WriteData)
                     End If
                 Next
                 SW.Close()
