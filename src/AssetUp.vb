@@ -90,7 +90,7 @@ Public Class AssetUp
     Private Sub 資産区分_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 資産区分.Leave
 
         ' The whole field becomes a single space; the commas are not just removed.
-        If 資産区分.Text.Contains(",") = "True" Then
+        If 資産区分.Text.Contains(",") = True Then
 
             MessageBox.Show("文字列に,(カンマ）は入力できません。空白に置き換えます。", "文字列チェック")
             '文字列の置き換え
@@ -109,7 +109,7 @@ Public Class AssetUp
     End Sub
     Private Sub 資産単位_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 資産単位.Leave
 
-        If 資産単位.Text.Contains(",") = "True" Then
+        If 資産単位.Text.Contains(",") = True Then
 
             MessageBox.Show("文字列に,(カンマ）は入力できません。空白に置き換えます。", "文字列チェック")
             '文字列の置き換え
@@ -119,7 +119,7 @@ Public Class AssetUp
     End Sub
     Private Sub 資産内容_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 資産内容.Leave
 
-        If 資産内容.Text.Contains(",") = "True" Then
+        If 資産内容.Text.Contains(",") = True Then
 
             MessageBox.Show("文字列に,(カンマ）は入力できません。空白に置き換えます。", "文字列チェック")
             '文字列の置き換え
@@ -130,7 +130,7 @@ Public Class AssetUp
 
     Private Sub 備考_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 備考.Leave
 
-        If 備考.Text.Contains(",") = "True" Then
+        If 備考.Text.Contains(",") = True Then
 
             MessageBox.Show("文字列に,(カンマ）は入力できません。空白に置き換えます。", "文字列チェック")
             '文字列の置き換え

@@ -87,7 +87,7 @@ Public Class RecordUp
     '記録区分
     Private Sub 記録区分_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles 記録区分.Leave
         ' A comma anywhere replaces the whole field with one full-width space.
-        If 記録区分.Text.Contains(",") = "True" Then
+        If 記録区分.Text.Contains(",") = True Then
             MessageBox.Show("文字列に,(カンマ）は入力できません。" + "空白に置き換えます。", "文字列チェック")
             記録区分.Text = "　"
         End If
@@ -95,14 +95,14 @@ Public Class RecordUp
     End Sub
 
     Private Sub 記録内容_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles 記録内容.Leave
-        If 記録内容.Text.Contains(",") = "True" Then
+        If 記録内容.Text.Contains(",") = True Then
             MessageBox.Show("文字列に,(カンマ）は入力できません。" + "空白に置き換えます。", "文字列チェック")
             記録内容.Text = "　"
         End If
     End Sub
 
     Private Sub 備考_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles 備考.Leave
-        If 備考.Text.Contains(",") = "True" Then
+        If 備考.Text.Contains(",") = True Then
             MessageBox.Show("文字列に,(カンマ）は入力できません。" + "空白に置き換えます。", "文字列チェック")
             備考.Text = "　"
         End If
@@ -141,7 +141,7 @@ Public Class RecordUp
 
     '添付ファイルリンク
     Private Sub 添付ファイル_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles 添付ファイル.Leave
-        If 添付ファイル.Text.Contains(",") = "True" Then
+        If 添付ファイル.Text.Contains(",") = True Then
             MessageBox.Show("文字列に,(カンマ）は入力できません。" + "空白に置き換えます。", "文字列チェック")
             添付ファイル.Text = "　"
         End If
